@@ -1,0 +1,3 @@
+Partial Public Class ArticoliWindow
+
+End Class
