@@ -21,7 +21,7 @@ Public Class Application
                                 ' Args(i + 1) is in range.
                                 Dim filePath As String = e.Args(i + 1)
                                 ' Prova a connettersi al database
-                                Dim csb As New Data.OleDb.OleDbConnectionStringBuilder(My.Settings.DevConnectionString)
+                                Dim csb As New System.Data.OleDb.OleDbConnectionStringBuilder(My.Settings.DevConnectionString)
                                 csb.DataSource = filePath
                                 Dim p As New SyncProfile
                                 p.ClientProgram = SyncProfile.ProgramType.WelsavioProfessional

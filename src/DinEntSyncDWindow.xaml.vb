@@ -795,7 +795,7 @@ Partial Public Class SyncWindow
         End Get
     End Property
 
-    Public ReadOnly Property Profile As SyncProfile
+    Public ReadOnly Property Profile As SyncProfile Implements IProgresContext.Profile
         Get
             Return Current.Profile
         End Get

@@ -628,7 +628,7 @@ Public Class ProductSyncWindow
         End Get
     End Property
 
-    Public ReadOnly Property Profile As SyncProfile
+    Public ReadOnly Property Profile As SyncProfile Implements IProgresContext.Profile
         Get
             Return Current.Profile
         End Get

@@ -58,7 +58,7 @@ Public Class ProfileEditDialog
     Private Sub AbilitaControlli()
         ' The cleared boxes are two-way bound, so Classic profiles are saved with an empty URL and
         ' empty admin login.
-        If CType(DataContext, SyncProfile).CommerceSite = SyncProfile.SiteType.WelsavioClassic Then
+        If CType(DataContext, SyncProfile).CommerceSite = SyncProfile.SiteType.ZenCart Then
             SiteURLLabel.IsEnabled = False
             SiteURLTextBox.Clear()
             SiteURLTextBox.IsEnabled = False
@@ -124,7 +124,7 @@ Public Class ProfileEditDialog
             ' Only indices that are valid SiteType values are expected here. An index of -1 would
             ' not convert to Byte.
             CType(DataContext, SyncProfile).CommerceSite = CType(Convert.ToByte(CommerceSiteComboBox.SelectedIndex), SyncProfile.SiteType)
-            If CommerceSiteComboBox.SelectedIndex = SyncProfile.SiteType.WelsavioClassic Then
+            If CommerceSiteComboBox.SelectedIndex = SyncProfile.SiteType.ZenCart Then
                 ' Changing the site type always resets the image path to that type's default,
                 ' which discards any custom path.
                 FtpImagesRelativePathTextBox.Text = "images"

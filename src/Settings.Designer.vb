@@ -3,6 +3,7 @@ Option Explicit On
 
 
 
+Namespace My
 <Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute(),  _
  Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Editors.SettingsDesigner.SettingsSingleFileGenerator", "14.0.0.0"),  _
  Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -119,8 +120,6 @@ End Sub
         End Get
     End Property
 End Class
-
-Namespace My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -128,9 +127,9 @@ Namespace My
     Friend Module MySettingsProperty
         
         <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
-        Friend ReadOnly Property Settings() As Global.DorveNor.MySettings
+        Friend ReadOnly Property Settings() As Global.DorveNor.My.MySettings
             Get
-                Return Global.DorveNor.MySettings.Default
+                Return Global.DorveNor.My.MySettings.Default
             End Get
         End Property
     End Module
