@@ -141,7 +141,7 @@ Public Class SyncUtil
 
         ' Categories are read only for WelsavioPro. For any other client program this returns
         ' Nothing.
-        If Current.Profile.ClientProgram = ClientProgram.WelsavioPro Then
+        If Current.Profile.ClientProgram = SyncProfile.ProgramType.WelsavioProfessional Then
 
             Dim ta As New WelsavioProDataSetTableAdapters.ArticoliTableAdapter
             ta.Connection.ConnectionString = Current.Profile.ConnectionString
@@ -188,7 +188,7 @@ Public Class SyncUtil
 
         Dim Result As Category = Nothing
 
-        If Current.Profile.ClientProgram = ClientProgram.WelsavioPro Then
+        If Current.Profile.ClientProgram = SyncProfile.ProgramType.WelsavioProfessional Then
 
             Dim ta As New WelsavioProDataSetTableAdapters.ArticoliTableAdapter
             ta.Connection.ConnectionString = Current.Profile.ConnectionString
@@ -233,7 +233,7 @@ Public Class SyncUtil
 
         Dim Result As Category = Nothing
 
-        If Current.Profile.ClientProgram = ClientProgram.WelsavioPro Then
+        If Current.Profile.ClientProgram = SyncProfile.ProgramType.WelsavioProfessional Then
 
             Dim ta As New WelsavioProDataSetTableAdapters.ArticoliTableAdapter
             ta.Connection.ConnectionString = Current.Profile.ConnectionString
@@ -402,7 +402,7 @@ Public Class SyncUtil
 
         ' Category subfolders are used only for ZenCart. Other sites keep every image of a type in
         ' one folder.
-        If Current.Profile.CommerceSite = CommerceSite.ZenCart Then
+        If Current.Profile.CommerceSite = SyncProfile.SiteType.ZenCart Then
 
             Dim sottopercorso As String = SottopercorsoCategoria(Codart)
 
