@@ -394,11 +394,11 @@ Namespace WelsavioEntDataSetTableAdapters
             Me._commandCollection(2) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(2).Connection = Me.Connection
             Me._commandCollection(2).CommandText = "SELECT     ISNULL(@Prefisso, '') + RIGHT('000000' + CONVERT(varchar(10), ISNULL("& _ 
-                "MAX(CASE WHEN SUBSTRING(CodAnag, LEN(ISNULL(@Prefisso, '')) + 1, 6) NOT LIKE '%["& _ 
-                "^0-9]%' THEN CONVERT(int, SUBSTRING(CodAnag, LEN(ISNULL(@Prefisso, '')) + 1, 6))"& _ 
-                " END), 0) + 1), 6 - LEN(ISNULL(@Prefisso, ''))) AS NuovoCodAnag"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM         T0"& _ 
-                "_Anagrafica"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE     (Tipo = @Tipo) AND (CodAnag LIKE ISNULL(@Prefisso, '') + "& _ 
-                "'%')"
+                "MAX(CASE WHEN SUBSTRING(RTRIM(CodAnag), LEN(ISNULL(@Prefisso, '')) + 1, 6) NOT L"& _ 
+                "IKE '%[^0-9]%' THEN CONVERT(int, SUBSTRING(RTRIM(CodAnag), LEN(ISNULL(@Prefisso,"& _ 
+                " '')) + 1, 6)) END), 0) + 1), 6 - LEN(ISNULL(@Prefisso, ''))) AS NuovoCodAnag"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"F"& _ 
+                "ROM         T0_Anagrafica"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE     (Tipo = @Tipo) AND (CodAnag LIKE ISNULL(@Pr"& _ 
+                "efisso, '') + '%')"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Tipo", Global.System.Data.SqlDbType.TinyInt, 1, Global.System.Data.ParameterDirection.Input, 0, 0, "Tipo", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Prefisso", Global.System.Data.SqlDbType.VarChar, 6, Global.System.Data.ParameterDirection.Input, 0, 0, "CodAnag", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
