@@ -42,7 +42,7 @@ Public Class MainForm
             ' Opzione sincronizza
             Select Case Current.Profile.ClientProgram
                 Case SyncProfile.ClientProgramType.WelsavioProfessional
-                    If Current.Profile.CommerceSite = SyncProfile.SiteType.DinEcommerce Then
+                    If Current.Profile.CommerceSite <> SyncProfile.SiteType.DinEcommerce Then
                         Dim d As New ProductSyncWindow
                         d.ShowDialog()
                     Else
@@ -93,7 +93,7 @@ Public Class MainForm
     Private Sub sincronizzaMenuItem_Click(sender As Object, e As RoutedEventArgs)
         Select Case Current.Profile.ClientProgram
             Case SyncProfile.ClientProgramType.WelsavioProfessional
-                If Current.Profile.CommerceSite = SyncProfile.SiteType.DinEcommerce Then
+                If Current.Profile.CommerceSite <> SyncProfile.SiteType.DinEcommerce Then
                     Dim d As New ProductSyncWindow
                     d.ShowDialog()
                 Else
