@@ -20,7 +20,7 @@ Public Class MainForm
         If Current.ManageArticles Then
             ' Opzione gestione articoli
             Select Case Current.Profile.ClientProgram
-                Case SyncProfile.ClientProgramType.WelsavioProfessional
+                Case SyncProfile.ProgramType.WelsavioProfessional
                     ' A given article code opens that single article; an empty or missing code
                     ' opens the full list.
                     If Not String.IsNullOrEmpty(Current.ArticleToManage) Then
@@ -41,7 +41,7 @@ Public Class MainForm
         ElseIf Current.Synchronize Then
             ' Opzione sincronizza
             Select Case Current.Profile.ClientProgram
-                Case SyncProfile.ClientProgramType.WelsavioProfessional
+                Case SyncProfile.ProgramType.WelsavioProfessional
                     If Current.Profile.CommerceSite <> SyncProfile.SiteType.DinEcommerce Then
                         Dim d As New ProductSyncWindow
                         d.ShowDialog()
@@ -77,7 +77,7 @@ Public Class MainForm
         ' Current.Profile is read without a check; Loaded closes the window when no profile was
         ' chosen.
         Select Case Current.Profile.ClientProgram
-            Case SyncProfile.ClientProgramType.WelsavioProfessional
+            Case SyncProfile.ProgramType.WelsavioProfessional
                 Dim d As New ArticoliWindow
                 d.ShowDialog()
             Case Else
@@ -92,7 +92,7 @@ Public Class MainForm
     ''' </summary>
     Private Sub sincronizzaMenuItem_Click(sender As Object, e As RoutedEventArgs)
         Select Case Current.Profile.ClientProgram
-            Case SyncProfile.ClientProgramType.WelsavioProfessional
+            Case SyncProfile.ProgramType.WelsavioProfessional
                 If Current.Profile.CommerceSite <> SyncProfile.SiteType.DinEcommerce Then
                     Dim d As New ProductSyncWindow
                     d.ShowDialog()
