@@ -116,7 +116,8 @@ Namespace ExportDataSetTableAdapters
                 "S.[Indirizzo], S.[CAP], S.[Località], S.[Provincia], S.[NumeroTelefono], S.[Nume"& _ 
                 "roFax], S.[Email], S.[PartitaIVA], S.[CodiceFiscale], S.[Predefinito], S.[CodNaz"& _ 
                 "ione], A.[IdAnag] FROM [din_Anagrafica_Spedizioni] S INNER JOIN [din_Anagrafica]"& _ 
-                " A ON S.[UserId] = A.[UserId] WHERE (A.[IdAnag] IS NOT NULL)"
+                " A ON S.[UserId] = A.[UserId] WHERE (A.[IdAnag] IS NOT NULL) AND (S.[IdSped] IS "& _ 
+                "NULL)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
         End Sub
         
