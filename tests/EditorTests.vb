@@ -4,7 +4,7 @@ Imports System.Xml.Linq
 ''' <summary>
 ''' The profile editor and the article editor, as far as they run without a window.
 ''' </summary>
-Public Class ArticleJobsTests
+Public Class EditorTests
 
     <Fact>
     Public Sub ProfileEditorBindsOnlyPropertiesOfSyncProfile()
