@@ -491,174 +491,6 @@ Partial Public Class WelsavioEntDataSet
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property LivelloRColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnLivelloR
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property FrequenzaRColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnFrequenzaR
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property TipoListinoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnTipoListino
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property InserisciListinoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnInserisciListino
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property Link_schemaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnLink_schema
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property RiferimentoWEBColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnRiferimentoWEB
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property DataCreazioneColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDataCreazione
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property CambioColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCambio
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property CodArtMovColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCodArtMov
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property FirmwareColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnFirmware
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property TempoProdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnTempoProd
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property PrezzoIvatoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPrezzoIvato
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property PubblicaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPubblica
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property VetrinaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnVetrina
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property PubblicaImmaginiColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPubblicaImmagini
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property NoteHTMLColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNoteHTML
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property EC_PreorderColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnEC_Preorder
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property EC_PreorderDataColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnEC_PreorderData
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property EC_EscludiDaFeedColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnEC_EscludiDaFeed
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property EC_SpedFissaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnEC_SpedFissa
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property EC_SpedSpeseColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnEC_SpedSpese
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -666,45 +498,6 @@ Partial Public Class WelsavioEntDataSet
                 Return Me.Rows.Count
             End Get
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As ArticoliRow
-            Get
-                Return CType(Me.Rows(index),ArticoliRow)
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddArticoliRow(ByVal row As ArticoliRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddArticoliRow(ByVal Codart As String, ByVal CodArt2 As String, ByVal Descrizione As String, ByVal DescrizioneSuppl As String, ByVal Um As String, ByVal Um1 As String, ByVal Conversione As Double, ByVal PrezzoStandard As Double, ByVal Sconti As String, ByVal parentIvaRowByFK_IVA_ARTICOLI As IvaRow, ByVal IdFornitore As Integer, ByVal IdCliente As Integer, ByVal CostoStandard As Double, ByVal DataModifica As Date, ByVal Ubicazioni As String, ByVal Peso As Double, ByVal Pdc As String, ByVal NoteArticolo As String, ByVal Gestione As Byte, ByVal Codcat As String, ByVal Scorta As Double, ByVal Ricarico As Double, ByVal NoteDescr As String, ByVal Stampa As Byte, ByVal TempoAppr As Short, ByVal OrdMin As Double, ByVal CodBarre As String, ByVal FotoArticolo As String, ByVal Ordinato As Double, ByVal Impegnato As Double, ByVal Costo2 As Double, ByVal Prezzo2 As Double, ByVal ScontiCosto As String, ByVal IdVarMaster As Integer, ByVal parentArticoli_MarcheRowByFK_T0_Articoli_T0_Articoli_Marche As Articoli_MarcheRow, ByVal PdcAcquisti As String, ByVal CodDivAcquisto As String, ByVal CostoValuta As Double, ByVal parentArticoliRowByFK_T0_Articoli_T0_Articoli As ArticoliRow, ByVal VoceCR As String, ByVal IDContoAnalitico As Integer, ByVal CostoUltimo As Double, ByVal CostoMedio As Double, ByVal Matricole As Boolean, ByVal Commerciale As Boolean, ByVal DimX As Double, ByVal DimY As Double, ByVal DimZ As Double, ByVal Rit_Soggetto As Boolean, ByVal IdRaee As Integer, ByVal Certificazioni As String, ByVal PesoConf As Double, ByVal PezziConf As Double, ByVal StatoUso As Byte, ByVal Garanzia As Integer, ByVal SchedaTecnica As String, ByVal LivelloR As Double, ByVal FrequenzaR As Integer, ByVal TipoListino As Byte, ByVal InserisciListino As Boolean, ByVal Link_schema As String, ByVal RiferimentoWEB As String, ByVal DataCreazione As Date, ByVal Cambio As Double, ByVal CodArtMov As String, ByVal Firmware As String, ByVal TempoProd As Short, ByVal PrezzoIvato As Boolean, ByVal Pubblica As Boolean, ByVal Vetrina As Boolean, ByVal PubblicaImmagini As Boolean, ByVal NoteHTML As String, ByVal EC_Preorder As Boolean, ByVal EC_PreorderData As Date, ByVal EC_EscludiDaFeed As Boolean, ByVal EC_SpedFissa As Boolean, ByVal EC_SpedSpese As Double) As ArticoliRow
-            Dim rowArticoliRow As ArticoliRow = CType(Me.NewRow,ArticoliRow)
-            Dim columnValuesArray() As Object = New Object() {Codart, CodArt2, Descrizione, DescrizioneSuppl, Um, Um1, Conversione, PrezzoStandard, Sconti, Nothing, IdFornitore, IdCliente, CostoStandard, DataModifica, Ubicazioni, Peso, Pdc, NoteArticolo, Gestione, Codcat, Scorta, Ricarico, NoteDescr, Stampa, TempoAppr, OrdMin, CodBarre, FotoArticolo, Ordinato, Impegnato, Costo2, Prezzo2, ScontiCosto, IdVarMaster, Nothing, PdcAcquisti, CodDivAcquisto, CostoValuta, Nothing, VoceCR, IDContoAnalitico, CostoUltimo, CostoMedio, Matricole, Commerciale, DimX, DimY, DimZ, Rit_Soggetto, IdRaee, Certificazioni, PesoConf, PezziConf, StatoUso, Garanzia, SchedaTecnica, LivelloR, FrequenzaR, TipoListino, InserisciListino, Link_schema, RiferimentoWEB, DataCreazione, Cambio, CodArtMov, Firmware, TempoProd, PrezzoIvato, Pubblica, Vetrina, PubblicaImmagini, NoteHTML, EC_Preorder, EC_PreorderData, EC_EscludiDaFeed, EC_SpedFissa, EC_SpedSpese}
-            If (Not (parentIvaRowByFK_IVA_ARTICOLI) Is Nothing) Then
-                columnValuesArray(9) = parentIvaRowByFK_IVA_ARTICOLI(0)
-            End If
-            If (Not (parentArticoli_MarcheRowByFK_T0_Articoli_T0_Articoli_Marche) Is Nothing) Then
-                columnValuesArray(34) = parentArticoli_MarcheRowByFK_T0_Articoli_T0_Articoli_Marche(0)
-            End If
-            If (Not (parentArticoliRowByFK_T0_Articoli_T0_Articoli) Is Nothing) Then
-                columnValuesArray(38) = parentArticoliRowByFK_T0_Articoli_T0_Articoli(0)
-            End If
-            rowArticoliRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowArticoliRow)
-            Return rowArticoliRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByCodart(ByVal Codart As String) As ArticoliRow
-            Return CType(Me.Rows.Find(New Object() {Codart}),ArticoliRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -997,12 +790,6 @@ Partial Public Class WelsavioEntDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewArticoliRow() As ArticoliRow
-            Return CType(Me.NewRow,ArticoliRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New ArticoliRow(builder)
         End Function
@@ -1039,12 +826,6 @@ Partial Public Class WelsavioEntDataSet
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent ArticoliRowDeleting(Me, New ArticoliRowChangeEvent(CType(e.Row,ArticoliRow), e.Action))
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveArticoliRow(ByVal row As ArticoliRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1183,23 +964,6 @@ Partial Public Class WelsavioEntDataSet
             End Get
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As CatMercRow
-            Get
-                Return CType(Me.Rows(index),CatMercRow)
-            End Get
-        End Property
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event CatMercRowChanging As CatMercRowChangeEventHandler
         
@@ -1211,28 +975,6 @@ Partial Public Class WelsavioEntDataSet
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event CatMercRowDeleted As CatMercRowChangeEventHandler
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddCatMercRow(ByVal row As CatMercRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddCatMercRow(ByVal CodCat As String, ByVal Descrizione As String, ByVal TipoCat As Byte) As CatMercRow
-            Dim rowCatMercRow As CatMercRow = CType(Me.NewRow,CatMercRow)
-            Dim columnValuesArray() As Object = New Object() {CodCat, Descrizione, TipoCat}
-            rowCatMercRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowCatMercRow)
-            Return rowCatMercRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByCodCat(ByVal CodCat As String) As CatMercRow
-            Return CType(Me.Rows.Find(New Object() {CodCat}),CatMercRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -1273,12 +1015,6 @@ Partial Public Class WelsavioEntDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewCatMercRow() As CatMercRow
-            Return CType(Me.NewRow,CatMercRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New CatMercRow(builder)
         End Function
@@ -1316,78 +1052,6 @@ Partial Public Class WelsavioEntDataSet
             MyBase.OnRowDeleting(e)
             RaiseEvent CatMercRowDeleting(Me, New CatMercRowChangeEvent(CType(e.Row,CatMercRow), e.Action))
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveCatMercRow(ByVal row As CatMercRow)
-            Me.Rows.Remove(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
-            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
-            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
-            Dim ds As WelsavioEntDataSet = New WelsavioEntDataSet()
-            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
-            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
-            any1.MinOccurs = New Decimal(0)
-            any1.MaxOccurs = Decimal.MaxValue
-            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
-            sequence.Items.Add(any1)
-            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
-            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
-            any2.MinOccurs = New Decimal(1)
-            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
-            sequence.Items.Add(any2)
-            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
-            attribute1.Name = "namespace"
-            attribute1.FixedValue = ds.Namespace
-            type.Attributes.Add(attribute1)
-            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
-            attribute2.Name = "tableTypeName"
-            attribute2.FixedValue = "CatMercDataTable"
-            type.Attributes.Add(attribute2)
-            type.Particle = sequence
-            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
-            If xs.Contains(dsSchema.TargetNamespace) Then
-                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
-                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
-                Try 
-                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
-                    dsSchema.Write(s1)
-                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
-                    Do While schemas.MoveNext
-                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
-                        s2.SetLength(0)
-                        schema.Write(s2)
-                        If (s1.Length = s2.Length) Then
-                            s1.Position = 0
-                            s2.Position = 0
-                            
-                            Do While ((s1.Position <> s1.Length)  _
-                                        AndAlso (s1.ReadByte = s2.ReadByte))
-                                
-                                
-                            Loop
-                            If (s1.Position = s1.Length) Then
-                                Return type
-                            End If
-                        End If
-                        
-                    Loop
-                Finally
-                    If (Not (s1) Is Nothing) Then
-                        s1.Close
-                    End If
-                    If (Not (s2) Is Nothing) Then
-                        s2.Close
-                    End If
-                End Try
-            End If
-            xs.Add(dsSchema)
-            Return type
-        End Function
         
     End Class
     
@@ -1490,34 +1154,6 @@ Partial Public Class WelsavioEntDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddArticoli_LingueRow(ByVal row As Articoli_LingueRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddArticoli_LingueRow(ByVal parentArticoliRowByFK_T0_Articoli_Lingue_T0_Articoli As ArticoliRow, ByVal parentLingueRowByFK_T0_Articoli_Lingue_T0_Lingue As LingueRow, ByVal Descrizione As String, ByVal DescrizioneSuppl As String) As Articoli_LingueRow
-            Dim rowArticoli_LingueRow As Articoli_LingueRow = CType(Me.NewRow,Articoli_LingueRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, Nothing, Descrizione, DescrizioneSuppl}
-            If (Not (parentArticoliRowByFK_T0_Articoli_Lingue_T0_Articoli) Is Nothing) Then
-                columnValuesArray(0) = parentArticoliRowByFK_T0_Articoli_Lingue_T0_Articoli(0)
-            End If
-            If (Not (parentLingueRowByFK_T0_Articoli_Lingue_T0_Lingue) Is Nothing) Then
-                columnValuesArray(1) = parentLingueRowByFK_T0_Articoli_Lingue_T0_Lingue(0)
-            End If
-            rowArticoli_LingueRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowArticoli_LingueRow)
-            Return rowArticoli_LingueRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByCodArtCodLingua(ByVal CodArt As String, ByVal CodLingua As String) As Articoli_LingueRow
-            Return CType(Me.Rows.Find(New Object() {CodArt, CodLingua}),Articoli_LingueRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As Articoli_LingueDataTable = CType(MyBase.Clone,Articoli_LingueDataTable)
             cln.InitVars
@@ -1558,12 +1194,6 @@ Partial Public Class WelsavioEntDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewArticoli_LingueRow() As Articoli_LingueRow
-            Return CType(Me.NewRow,Articoli_LingueRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New Articoli_LingueRow(builder)
         End Function
@@ -1600,12 +1230,6 @@ Partial Public Class WelsavioEntDataSet
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent Articoli_LingueRowDeleting(Me, New Articoli_LingueRowChangeEvent(CType(e.Row,Articoli_LingueRow), e.Action))
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveArticoli_LingueRow(ByVal row As Articoli_LingueRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1794,127 +1418,6 @@ Partial Public Class WelsavioEntDataSet
             End Get
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property n4Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnn4
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property n5Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnn5
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property c1Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnc1
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property c2Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnc2
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property c3Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnc3
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property c4Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnc4
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property c5Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnc5
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property c6Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnc6
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property d1Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnd1
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property d2Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnd2
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property d3Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnd3
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property d4Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnd4
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property NoteColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNote
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As GenericaRow
-            Get
-                Return CType(Me.Rows(index),GenericaRow)
-            End Get
-        End Property
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event GenericaRowChanging As GenericaRowChangeEventHandler
         
@@ -1925,12 +1428,6 @@ Partial Public Class WelsavioEntDataSet
     
     Partial Public Class LingueDataTable
         Inherits Global.System.Data.TypedTableBase(Of LingueRow)
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByCodLingua(ByVal CodLingua As String) As LingueRow
-            Return CType(Me.Rows.Find(New Object() {CodLingua}),LingueRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -1970,12 +1467,6 @@ Partial Public Class WelsavioEntDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewLingueRow() As LingueRow
-            Return CType(Me.NewRow,LingueRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New LingueRow(builder)
         End Function
@@ -2012,12 +1503,6 @@ Partial Public Class WelsavioEntDataSet
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent LingueRowDeleting(Me, New LingueRowChangeEvent(CType(e.Row,LingueRow), e.Action))
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveLingueRow(ByVal row As LingueRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -2138,31 +1623,6 @@ Partial Public Class WelsavioEntDataSet
             End Get
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property DescrizioneColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDescrizione
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As Articoli_MarcheRow
-            Get
-                Return CType(Me.Rows(index),Articoli_MarcheRow)
-            End Get
-        End Property
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event Articoli_MarcheRowChanging As Articoli_MarcheRowChangeEventHandler
         
@@ -2174,28 +1634,6 @@ Partial Public Class WelsavioEntDataSet
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event Articoli_MarcheRowDeleted As Articoli_MarcheRowChangeEventHandler
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddArticoli_MarcheRow(ByVal row As Articoli_MarcheRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddArticoli_MarcheRow(ByVal Marca As String, ByVal Descrizione As String) As Articoli_MarcheRow
-            Dim rowArticoli_MarcheRow As Articoli_MarcheRow = CType(Me.NewRow,Articoli_MarcheRow)
-            Dim columnValuesArray() As Object = New Object() {Marca, Descrizione}
-            rowArticoli_MarcheRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowArticoli_MarcheRow)
-            Return rowArticoli_MarcheRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByMarca(ByVal Marca As String) As Articoli_MarcheRow
-            Return CType(Me.Rows.Find(New Object() {Marca}),Articoli_MarcheRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -2230,12 +1668,6 @@ Partial Public Class WelsavioEntDataSet
             Me.columnMarca.Unique = true
             Me.columnMarca.MaxLength = 10
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewArticoli_MarcheRow() As Articoli_MarcheRow
-            Return CType(Me.NewRow,Articoli_MarcheRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -2276,78 +1708,6 @@ Partial Public Class WelsavioEntDataSet
             MyBase.OnRowDeleting(e)
             RaiseEvent Articoli_MarcheRowDeleting(Me, New Articoli_MarcheRowChangeEvent(CType(e.Row,Articoli_MarcheRow), e.Action))
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveArticoli_MarcheRow(ByVal row As Articoli_MarcheRow)
-            Me.Rows.Remove(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
-            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
-            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
-            Dim ds As WelsavioEntDataSet = New WelsavioEntDataSet()
-            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
-            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
-            any1.MinOccurs = New Decimal(0)
-            any1.MaxOccurs = Decimal.MaxValue
-            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
-            sequence.Items.Add(any1)
-            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
-            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
-            any2.MinOccurs = New Decimal(1)
-            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
-            sequence.Items.Add(any2)
-            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
-            attribute1.Name = "namespace"
-            attribute1.FixedValue = ds.Namespace
-            type.Attributes.Add(attribute1)
-            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
-            attribute2.Name = "tableTypeName"
-            attribute2.FixedValue = "Articoli_MarcheDataTable"
-            type.Attributes.Add(attribute2)
-            type.Particle = sequence
-            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
-            If xs.Contains(dsSchema.TargetNamespace) Then
-                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
-                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
-                Try 
-                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
-                    dsSchema.Write(s1)
-                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
-                    Do While schemas.MoveNext
-                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
-                        s2.SetLength(0)
-                        schema.Write(s2)
-                        If (s1.Length = s2.Length) Then
-                            s1.Position = 0
-                            s2.Position = 0
-                            
-                            Do While ((s1.Position <> s1.Length)  _
-                                        AndAlso (s1.ReadByte = s2.ReadByte))
-                                
-                                
-                            Loop
-                            If (s1.Position = s1.Length) Then
-                                Return type
-                            End If
-                        End If
-                        
-                    Loop
-                Finally
-                    If (Not (s1) Is Nothing) Then
-                        s1.Close
-                    End If
-                    If (Not (s2) Is Nothing) Then
-                        s2.Close
-                    End If
-                End Try
-            End If
-            xs.Add(dsSchema)
-            Return type
-        End Function
         
     End Class
     
@@ -3559,14 +2919,6 @@ Partial Public Class WelsavioEntDataSet
             End Get
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As Q_ArticoliRow
-            Get
-                Return CType(Me.Rows(index),Q_ArticoliRow)
-            End Get
-        End Property
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event Q_ArticoliRowChanging As Q_ArticoliRowChangeEventHandler
         
@@ -3592,28 +2944,6 @@ Partial Public Class WelsavioEntDataSet
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event Q_CategorieRowDeleted As Q_CategorieRowChangeEventHandler
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddQ_CategorieRow(ByVal row As Q_CategorieRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddQ_CategorieRow(ByVal CodCat As String, ByVal Descrizione As String) As Q_CategorieRow
-            Dim rowQ_CategorieRow As Q_CategorieRow = CType(Me.NewRow,Q_CategorieRow)
-            Dim columnValuesArray() As Object = New Object() {CodCat, Descrizione}
-            rowQ_CategorieRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowQ_CategorieRow)
-            Return rowQ_CategorieRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByCodCat(ByVal CodCat As String) As Q_CategorieRow
-            Return CType(Me.Rows.Find(New Object() {CodCat}),Q_CategorieRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -3647,12 +2977,6 @@ Partial Public Class WelsavioEntDataSet
             Me.columnCodCat.AllowDBNull = false
             Me.columnCodCat.Unique = true
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewQ_CategorieRow() As Q_CategorieRow
-            Return CType(Me.NewRow,Q_CategorieRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -3692,12 +3016,6 @@ Partial Public Class WelsavioEntDataSet
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent Q_CategorieRowDeleting(Me, New Q_CategorieRowChangeEvent(CType(e.Row,Q_CategorieRow), e.Action))
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveQ_CategorieRow(ByVal row As Q_CategorieRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -3934,23 +3252,6 @@ Partial Public Class WelsavioEntDataSet
             End Get
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As Q_PagamentiRow
-            Get
-                Return CType(Me.Rows(index),Q_PagamentiRow)
-            End Get
-        End Property
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event Q_PagamentiRowChanging As Q_PagamentiRowChangeEventHandler
         
@@ -3976,12 +3277,6 @@ Partial Public Class WelsavioEntDataSet
             Me.columncodtab.AllowDBNull = false
             Me.columndescrizione.AllowDBNull = false
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewQ_ProduttoriRow() As Q_ProduttoriRow
-            Return CType(Me.NewRow,Q_ProduttoriRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -4021,12 +3316,6 @@ Partial Public Class WelsavioEntDataSet
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent Q_ProduttoriRowDeleting(Me, New Q_ProduttoriRowChangeEvent(CType(e.Row,Q_ProduttoriRow), e.Action))
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveQ_ProduttoriRow(ByVal row As Q_ProduttoriRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -4279,23 +3568,6 @@ Partial Public Class WelsavioEntDataSet
             End Get
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As ListiniRow
-            Get
-                Return CType(Me.Rows(index),ListiniRow)
-            End Get
-        End Property
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event ListiniRowChanging As ListiniRowChangeEventHandler
         
@@ -4307,28 +3579,6 @@ Partial Public Class WelsavioEntDataSet
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event ListiniRowDeleted As ListiniRowChangeEventHandler
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddListiniRow(ByVal row As ListiniRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddListiniRow(ByVal CodListino As String, ByVal Descrizione As String, ByVal Anagrafica As Byte, ByVal CodDiv As String, ByVal note As String, ByVal DataInizio As Date, ByVal DataFine As Date, ByVal Predefinito As Boolean, ByVal Aggiorna As Boolean, ByVal TipoOrigine As Byte, ByVal Operatore As String, ByVal Operando As Double, ByVal Sconti As String, ByVal DecimaliArr As Byte, ByVal ModScontiAnag As Byte, ByVal DataModifica As Date, ByVal UtenteModifica As String, ByVal IdFotoTipo As Integer) As ListiniRow
-            Dim rowListiniRow As ListiniRow = CType(Me.NewRow,ListiniRow)
-            Dim columnValuesArray() As Object = New Object() {CodListino, Descrizione, Anagrafica, CodDiv, note, DataInizio, DataFine, Predefinito, Aggiorna, TipoOrigine, Operatore, Operando, Sconti, DecimaliArr, ModScontiAnag, DataModifica, UtenteModifica, IdFotoTipo}
-            rowListiniRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowListiniRow)
-            Return rowListiniRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByCodListino(ByVal CodListino As String) As ListiniRow
-            Return CType(Me.Rows.Find(New Object() {CodListino}),ListiniRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -4418,12 +3668,6 @@ Partial Public Class WelsavioEntDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewAnagraficaListiniRow() As AnagraficaListiniRow
-            Return CType(Me.NewRow,AnagraficaListiniRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New AnagraficaListiniRow(builder)
         End Function
@@ -4460,12 +3704,6 @@ Partial Public Class WelsavioEntDataSet
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent AnagraficaListiniRowDeleting(Me, New AnagraficaListiniRowChangeEvent(CType(e.Row,AnagraficaListiniRow), e.Action))
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveAnagraficaListiniRow(ByVal row As AnagraficaListiniRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -4584,97 +3822,9 @@ Partial Public Class WelsavioEntDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property TipoOrdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnTipoOrd
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property AnnoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnAnno
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property NOrdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNOrd
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property DataOrdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDataOrd
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property IdAnagColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnIdAnag
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property RagioneSocialeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnRagioneSociale
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property Rag2Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnRag2
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property IndirizzoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnIndirizzo
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property CAPColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCAP
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property LocalitàColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnLocalità
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property ProvinciaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnProvincia
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property CodPagColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCodPag
             End Get
         End Property
         
@@ -5226,233 +4376,6 @@ Partial Public Class WelsavioEntDataSet
                 Return Me.columnIdCommessa
             End Get
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property IdCommessaSottoImpColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnIdCommessaSottoImp
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property IdCommessaSottoOrdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnIdCommessaSottoOrd
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property QtàInProdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnQtàInProd
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property QtàProdottaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnQtàProdotta
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property SeqLancioProdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnSeqLancioProd
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property RifNCommessaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnRifNCommessa
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property RifAnnoCommessaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnRifAnnoCommessa
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property RifAltroCommessaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnRifAltroCommessa
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property IdSottoOrd_CollColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnIdSottoOrd_Coll
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property IdSottoOrd_ParonColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnIdSottoOrd_Paron
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property DimXColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDimX
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property DimYColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDimY
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property DimZColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDimZ
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property IdCommessaSottoOrdLavColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnIdCommessaSottoOrdLav
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property CodDogColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCodDog
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property RAEEColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnRAEE
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property ConsegnaConfColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnConsegnaConf
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property StatoOrdineColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnStatoOrdine
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property CostoStandardColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCostoStandard
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property ScontiCostoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnScontiCosto
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property IdCommessaSottoPrevColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnIdCommessaSottoPrev
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property IdAnagRifColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnIdAnagRif
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As OrdiniSottoRow
-            Get
-                Return CType(Me.Rows(index),OrdiniSottoRow)
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddOrdiniSottoRow(ByVal row As OrdiniSottoRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddOrdiniSottoRow(ByVal parentOrdiniRowByFK_T1_Ordini_sotto_T1_Ordini As OrdiniRow, ByVal NRiga As Integer, ByVal parentArticoliRowByFK_T1_Ordini_sotto_T0_Articoli As ArticoliRow, ByVal Descrizione As String, ByVal Quantità As Double, ByVal Prezzo As Double, ByVal Um As String, ByVal parentIvaRowByFK_IVA_ORDINI As IvaRow, ByVal Pdc As String, ByVal Sconti As String, ByVal Consegna As Date, ByVal Movimento As String, ByVal QtàEvasa As Double, ByVal Saldato As Boolean, ByVal Totriga As Double, ByVal Provv As Double, ByVal List As String, ByVal NoteDescr As String, ByVal Codcat As String, ByVal Tratt As Byte, ByVal Sped As Integer, ByVal Libero1 As String, ByVal Libero2 As String, ByVal Libero3 As Double, ByVal Libero4 As Double, ByVal Libero5 As Date, ByVal Libero6 As Date, ByVal QDaEv As Double, ByVal ASaldo As Boolean, ByVal TipoImporto As Byte, ByVal IdPacchetto As Integer, ByVal CausRiga As String, ByVal OrigineSconti As Byte, ByVal parentOrdiniSottoRowByFK_T1_Ordini_sotto_T1_Ordini_sotto As OrdiniSottoRow, ByVal Ragg As String, ByVal SaltoPagina As Boolean, ByVal ProvvImporto As Decimal, ByVal ProvvSub As Double, ByVal ProvvImportoSub As Decimal, ByVal IdCalamaioSotto As Integer, ByVal IdCommessa As Integer, ByVal IdCommessaSottoImp As Integer, ByVal IdCommessaSottoOrd As Integer, ByVal QtàInProd As Double, ByVal QtàProdotta As Double, ByVal SeqLancioProd As Integer, ByVal RifNCommessa As Integer, ByVal RifAnnoCommessa As Integer, ByVal RifAltroCommessa As String, ByVal IdSottoOrd_Coll As Integer, ByVal IdSottoOrd_Paron As Integer, ByVal DimX As Double, ByVal DimY As Double, ByVal DimZ As Double, ByVal IdCommessaSottoOrdLav As Integer, ByVal CodDog As String, ByVal RAEE As Double, ByVal ConsegnaConf As Date, ByVal StatoOrdine As Byte, ByVal CostoStandard As Double, ByVal ScontiCosto As String, ByVal IdCommessaSottoPrev As Integer, ByVal IdAnagRif As Integer) As OrdiniSottoRow
-            Dim rowOrdiniSottoRow As OrdiniSottoRow = CType(Me.NewRow,OrdiniSottoRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, Nothing, NRiga, Nothing, Descrizione, Quantità, Prezzo, Um, Nothing, Pdc, Sconti, Consegna, Movimento, QtàEvasa, Saldato, Totriga, Provv, List, NoteDescr, Codcat, Tratt, Sped, Libero1, Libero2, Libero3, Libero4, Libero5, Libero6, QDaEv, ASaldo, TipoImporto, IdPacchetto, CausRiga, OrigineSconti, Nothing, Ragg, SaltoPagina, ProvvImporto, ProvvSub, ProvvImportoSub, IdCalamaioSotto, IdCommessa, IdCommessaSottoImp, IdCommessaSottoOrd, QtàInProd, QtàProdotta, SeqLancioProd, RifNCommessa, RifAnnoCommessa, RifAltroCommessa, IdSottoOrd_Coll, IdSottoOrd_Paron, DimX, DimY, DimZ, IdCommessaSottoOrdLav, CodDog, RAEE, ConsegnaConf, StatoOrdine, CostoStandard, ScontiCosto, IdCommessaSottoPrev, IdAnagRif}
-            If (Not (parentOrdiniRowByFK_T1_Ordini_sotto_T1_Ordini) Is Nothing) Then
-                columnValuesArray(1) = parentOrdiniRowByFK_T1_Ordini_sotto_T1_Ordini(0)
-            End If
-            If (Not (parentArticoliRowByFK_T1_Ordini_sotto_T0_Articoli) Is Nothing) Then
-                columnValuesArray(3) = parentArticoliRowByFK_T1_Ordini_sotto_T0_Articoli(0)
-            End If
-            If (Not (parentIvaRowByFK_IVA_ORDINI) Is Nothing) Then
-                columnValuesArray(8) = parentIvaRowByFK_IVA_ORDINI(0)
-            End If
-            If (Not (parentOrdiniSottoRowByFK_T1_Ordini_sotto_T1_Ordini_sotto) Is Nothing) Then
-                columnValuesArray(34) = parentOrdiniSottoRowByFK_T1_Ordini_sotto_T1_Ordini_sotto(0)
-            End If
-            rowOrdiniSottoRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowOrdiniSottoRow)
-            Return rowOrdiniSottoRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByIdSottoOrd(ByVal IdSottoOrd As Integer) As OrdiniSottoRow
-            Return CType(Me.Rows.Find(New Object() {IdSottoOrd}),OrdiniSottoRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -6292,93 +5215,11 @@ Partial Public Class WelsavioEntDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property GiorniMaxColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnGiorniMax
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property PercorsoImmaginiColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnPercorsoImmagini
             End Get
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property PortoAddebitoSpeseColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPortoAddebitoSpese
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
-            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
-            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
-            Dim ds As WelsavioEntDataSet = New WelsavioEntDataSet()
-            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
-            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
-            any1.MinOccurs = New Decimal(0)
-            any1.MaxOccurs = Decimal.MaxValue
-            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
-            sequence.Items.Add(any1)
-            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
-            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
-            any2.MinOccurs = New Decimal(1)
-            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
-            sequence.Items.Add(any2)
-            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
-            attribute1.Name = "namespace"
-            attribute1.FixedValue = ds.Namespace
-            type.Attributes.Add(attribute1)
-            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
-            attribute2.Name = "tableTypeName"
-            attribute2.FixedValue = "Dati_AziendaDataTable"
-            type.Attributes.Add(attribute2)
-            type.Particle = sequence
-            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
-            If xs.Contains(dsSchema.TargetNamespace) Then
-                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
-                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
-                Try 
-                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
-                    dsSchema.Write(s1)
-                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
-                    Do While schemas.MoveNext
-                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
-                        s2.SetLength(0)
-                        schema.Write(s2)
-                        If (s1.Length = s2.Length) Then
-                            s1.Position = 0
-                            s2.Position = 0
-                            
-                            Do While ((s1.Position <> s1.Length)  _
-                                        AndAlso (s1.ReadByte = s2.ReadByte))
-                                
-                                
-                            Loop
-                            If (s1.Position = s1.Length) Then
-                                Return type
-                            End If
-                        End If
-                        
-                    Loop
-                Finally
-                    If (Not (s1) Is Nothing) Then
-                        s1.Close
-                    End If
-                    If (Not (s2) Is Nothing) Then
-                        s2.Close
-                    End If
-                End Try
-            End If
-            xs.Add(dsSchema)
-            Return type
-        End Function
         
     End Class
     
@@ -6440,23 +5281,6 @@ Partial Public Class WelsavioEntDataSet
             End Get
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As FotoDaCopiareRow
-            Get
-                Return CType(Me.Rows(index),FotoDaCopiareRow)
-            End Get
-        End Property
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event FotoDaCopiareRowChanging As FotoDaCopiareRowChangeEventHandler
         
@@ -6468,25 +5292,6 @@ Partial Public Class WelsavioEntDataSet
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event FotoDaCopiareRowDeleted As FotoDaCopiareRowChangeEventHandler
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddFotoDaCopiareRow(ByVal row As FotoDaCopiareRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddFotoDaCopiareRow(ByVal parentArticoliRowByFK_T0_Articoli_Foto_T0_Articoli As ArticoliRow, ByVal NomeFile As String) As FotoDaCopiareRow
-            Dim rowFotoDaCopiareRow As FotoDaCopiareRow = CType(Me.NewRow,FotoDaCopiareRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, NomeFile}
-            If (Not (parentArticoliRowByFK_T0_Articoli_Foto_T0_Articoli) Is Nothing) Then
-                columnValuesArray(0) = parentArticoliRowByFK_T0_Articoli_Foto_T0_Articoli(0)
-            End If
-            rowFotoDaCopiareRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowFotoDaCopiareRow)
-            Return rowFotoDaCopiareRow
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -6519,12 +5324,6 @@ Partial Public Class WelsavioEntDataSet
             Me.columnCodart.AllowDBNull = false
             Me.columnCodart.MaxLength = 50
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewFotoDaCopiareRow() As FotoDaCopiareRow
-            Return CType(Me.NewRow,FotoDaCopiareRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -6565,78 +5364,6 @@ Partial Public Class WelsavioEntDataSet
             MyBase.OnRowDeleting(e)
             RaiseEvent FotoDaCopiareRowDeleting(Me, New FotoDaCopiareRowChangeEvent(CType(e.Row,FotoDaCopiareRow), e.Action))
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveFotoDaCopiareRow(ByVal row As FotoDaCopiareRow)
-            Me.Rows.Remove(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
-            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
-            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
-            Dim ds As WelsavioEntDataSet = New WelsavioEntDataSet()
-            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
-            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
-            any1.MinOccurs = New Decimal(0)
-            any1.MaxOccurs = Decimal.MaxValue
-            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
-            sequence.Items.Add(any1)
-            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
-            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
-            any2.MinOccurs = New Decimal(1)
-            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
-            sequence.Items.Add(any2)
-            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
-            attribute1.Name = "namespace"
-            attribute1.FixedValue = ds.Namespace
-            type.Attributes.Add(attribute1)
-            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
-            attribute2.Name = "tableTypeName"
-            attribute2.FixedValue = "FotoDaCopiareDataTable"
-            type.Attributes.Add(attribute2)
-            type.Particle = sequence
-            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
-            If xs.Contains(dsSchema.TargetNamespace) Then
-                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
-                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
-                Try 
-                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
-                    dsSchema.Write(s1)
-                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
-                    Do While schemas.MoveNext
-                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
-                        s2.SetLength(0)
-                        schema.Write(s2)
-                        If (s1.Length = s2.Length) Then
-                            s1.Position = 0
-                            s2.Position = 0
-                            
-                            Do While ((s1.Position <> s1.Length)  _
-                                        AndAlso (s1.ReadByte = s2.ReadByte))
-                                
-                                
-                            Loop
-                            If (s1.Position = s1.Length) Then
-                                Return type
-                            End If
-                        End If
-                        
-                    Loop
-                Finally
-                    If (Not (s1) Is Nothing) Then
-                        s1.Close
-                    End If
-                    If (Not (s2) Is Nothing) Then
-                        s2.Close
-                    End If
-                End Try
-            End If
-            xs.Add(dsSchema)
-            Return type
-        End Function
         
     End Class
     
@@ -6683,14 +5410,6 @@ Partial Public Class WelsavioEntDataSet
         Public ReadOnly Property IdFotoTipoColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnIdFotoTipo
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property DescrizioneColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDescrizione
             End Get
         End Property
         

@@ -9,94 +9,6 @@ Partial Public Class WelsavioProDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddZen_Q_ArticoliRow(ByVal row As Zen_Q_ArticoliRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddZen_Q_ArticoliRow( _
-                    ByVal ListinoPubblico As String,  _
-                    ByVal Listino1 As String,  _
-                    ByVal Codart As String,  _
-                    ByVal CodArt2 As String,  _
-                    ByVal Descrizione As String,  _
-                    ByVal Descr_Suppl As String,  _
-                    ByVal Conversione As Double,  _
-                    ByVal Prezzo_vendita As Double,  _
-                    ByVal ScArt1 As Double,  _
-                    ByVal ScArt2 As Double,  _
-                    ByVal Codiva As String,  _
-                    ByVal FornAb As Integer,  _
-                    ByVal Costo_acquisto As Double,  _
-                    ByVal Data_acquisto As Date,  _
-                    ByVal Ubicazioni As String,  _
-                    ByVal Peso As Double,  _
-                    ByVal Pdc As String,  _
-                    ByVal Note_Art As String,  _
-                    ByVal Gestione As Byte,  _
-                    ByVal Codcat As String,  _
-                    ByVal Scorta As Double,  _
-                    ByVal Ricarico As Double,  _
-                    ByVal NoteDescr As String,  _
-                    ByVal Stampa As Byte,  _
-                    ByVal StatoUso As Byte,  _
-                    ByVal CodBarre As String,  _
-                    ByVal TipoImb As String,  _
-                    ByVal TipoConf As String,  _
-                    ByVal PesoConf As Double,  _
-                    ByVal OrdMin As Integer,  _
-                    ByVal PezziConf As Integer,  _
-                    ByVal PezziImb As Integer,  _
-                    ByVal TempoAppr As Integer,  _
-                    ByVal Um As String,  _
-                    ByVal Um1 As String,  _
-                    ByVal Vini_NC As String,  _
-                    ByVal Vini_Capacità As Double,  _
-                    ByVal Vini_Cod_Sfuso As String,  _
-                    ByVal CdiC As String,  _
-                    ByVal Libero1 As String,  _
-                    ByVal Libero2 As String,  _
-                    ByVal Libero3 As Double,  _
-                    ByVal Libero4 As Double,  _
-                    ByVal Libero5 As Date,  _
-                    ByVal Libero6 As Date,  _
-                    ByVal CLavoroEst As Boolean,  _
-                    ByVal ScArt3 As Double,  _
-                    ByVal ScArt4 As Double,  _
-                    ByVal VocediC As String,  _
-                    ByVal LivelloR As Double,  _
-                    ByVal LottoEco As Double,  _
-                    ByVal ConsumoAnnuo As Double,  _
-                    ByVal CostoImmag As Double,  _
-                    ByVal CostoOrdine As Double,  _
-                    ByVal Altezza As Double,  _
-                    ByVal Larghezza As Double,  _
-                    ByVal Profondità As Double,  _
-                    ByVal SoggettoRi As Boolean,  _
-                    ByVal Cod_RAEE As String,  _
-                    ByVal ScortaMax As Double,  _
-                    ByVal Marca As String,  _
-                    ByVal IdUtenteIns As Integer,  _
-                    ByVal CodStat As String,  _
-                    ByVal PesoLordo As Double,  _
-                    ByVal Note_Art2 As String,  _
-                    ByVal Avvert As String,  _
-                    ByVal NoteHTML As String,  _
-                    ByVal PrezzoPubblico As Double,  _
-                    ByVal PrezziListini As String,  _
-                    ByVal Giacenza As Integer,  _
-                    ByVal QtaMinOrdine As Integer,  _
-                    ByVal Pubblica As Short) As Zen_Q_ArticoliRow
-            Dim rowZen_Q_ArticoliRow As Zen_Q_ArticoliRow = CType(Me.NewRow,Zen_Q_ArticoliRow)
-            Dim columnValuesArray() As Object = New Object() {ListinoPubblico, Listino1, Codart, CodArt2, Descrizione, Descr_Suppl, Conversione, Prezzo_vendita, ScArt1, ScArt2, Codiva, FornAb, Costo_acquisto, Data_acquisto, Ubicazioni, Peso, Pdc, Note_Art, Gestione, Codcat, Scorta, Ricarico, NoteDescr, Stampa, StatoUso, CodBarre, TipoImb, TipoConf, PesoConf, OrdMin, PezziConf, PezziImb, TempoAppr, Um, Um1, Vini_NC, Vini_Capacità, Vini_Cod_Sfuso, CdiC, Libero1, Libero2, Libero3, Libero4, Libero5, Libero6, CLavoroEst, ScArt3, ScArt4, VocediC, LivelloR, LottoEco, ConsumoAnnuo, CostoImmag, CostoOrdine, Altezza, Larghezza, Profondità, SoggettoRi, Cod_RAEE, ScortaMax, Marca, IdUtenteIns, CodStat, PesoLordo, Note_Art2, Avvert, NoteHTML, PrezzoPubblico, PrezziListini, Giacenza, QtaMinOrdine, Pubblica}
-            rowZen_Q_ArticoliRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowZen_Q_ArticoliRow)
-            Return rowZen_Q_ArticoliRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As Zen_Q_ArticoliDataTable = CType(MyBase.Clone,Zen_Q_ArticoliDataTable)
             cln.InitVars
@@ -373,12 +285,6 @@ Partial Public Class WelsavioProDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewZen_Q_ArticoliRow() As Zen_Q_ArticoliRow
-            Return CType(Me.NewRow,Zen_Q_ArticoliRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New Zen_Q_ArticoliRow(builder)
         End Function
@@ -423,12 +329,6 @@ Partial Public Class WelsavioProDataSet
             If (Not (Me.Zen_Q_ArticoliRowDeletingEvent) Is Nothing) Then
                 RaiseEvent Zen_Q_ArticoliRowDeleting(Me, New Zen_Q_ArticoliRowChangeEvent(CType(e.Row,Zen_Q_ArticoliRow), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveZen_Q_ArticoliRow(ByVal row As Zen_Q_ArticoliRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

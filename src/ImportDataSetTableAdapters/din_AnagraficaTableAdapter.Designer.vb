@@ -71,33 +71,6 @@ Namespace ImportDataSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitAdapter()
             Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
-            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
-            tableMapping.SourceTable = "Table"
-            tableMapping.DataSetTable = "din_Anagrafica"
-            tableMapping.ColumnMappings.Add("IdAnag", "IdAnag")
-            tableMapping.ColumnMappings.Add("CodAnag", "CodAnag")
-            tableMapping.ColumnMappings.Add("Tipo", "Tipo")
-            tableMapping.ColumnMappings.Add("RagioneSociale", "RagioneSociale")
-            tableMapping.ColumnMappings.Add("Rag2", "Rag2")
-            tableMapping.ColumnMappings.Add("Indirizzo", "Indirizzo")
-            tableMapping.ColumnMappings.Add("CAP", "CAP")
-            tableMapping.ColumnMappings.Add("Località", "Località")
-            tableMapping.ColumnMappings.Add("Provincia", "Provincia")
-            tableMapping.ColumnMappings.Add("PartitaIVA", "PartitaIVA")
-            tableMapping.ColumnMappings.Add("CodiceFiscale", "CodiceFiscale")
-            tableMapping.ColumnMappings.Add("NumeroTelefono", "NumeroTelefono")
-            tableMapping.ColumnMappings.Add("NumeroFax", "NumeroFax")
-            tableMapping.ColumnMappings.Add("Cell", "Cell")
-            tableMapping.ColumnMappings.Add("Internet", "Internet")
-            tableMapping.ColumnMappings.Add("Email", "Email")
-            tableMapping.ColumnMappings.Add("CodPag", "CodPag")
-            tableMapping.ColumnMappings.Add("CodIva", "CodIva")
-            tableMapping.ColumnMappings.Add("Nota", "Nota")
-            tableMapping.ColumnMappings.Add("CodListino", "CodListino")
-            tableMapping.ColumnMappings.Add("ScontiRiga", "ScontiRiga")
-            tableMapping.ColumnMappings.Add("ScontiCalce", "ScontiCalce")
-            tableMapping.ColumnMappings.Add("Codag", "Codag")
-            Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.InsertCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [din_Anagrafica] ([IdAnag], [CodAnag], [Tipo], [RagioneSociale], [Ra"& _ 

@@ -71,20 +71,6 @@ Namespace ImportDataSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitAdapter()
             Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
-            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
-            tableMapping.SourceTable = "Table"
-            tableMapping.DataSetTable = "din_IVA"
-            tableMapping.ColumnMappings.Add("CodIva", "CodIva")
-            tableMapping.ColumnMappings.Add("Descrizione", "Descrizione")
-            tableMapping.ColumnMappings.Add("Aliquota", "Aliquota")
-            tableMapping.ColumnMappings.Add("Tipo", "Tipo")
-            tableMapping.ColumnMappings.Add("Predefinito", "Predefinito")
-            tableMapping.ColumnMappings.Add("Plafond", "Plafond")
-            tableMapping.ColumnMappings.Add("IntraCEE", "IntraCEE")
-            tableMapping.ColumnMappings.Add("Escludi", "Escludi")
-            tableMapping.ColumnMappings.Add("RC", "RC")
-            tableMapping.ColumnMappings.Add("Oro", "Oro")
-            Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.InsertCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [din_IVA] ([CodIva], [Descrizione], [Aliquota], [Tipo], [Predefinito"& _ 

@@ -71,17 +71,6 @@ Namespace ImportDataSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitAdapter()
             Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
-            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
-            tableMapping.SourceTable = "Table"
-            tableMapping.DataSetTable = "din_Listini"
-            tableMapping.ColumnMappings.Add("CodListino", "CodListino")
-            tableMapping.ColumnMappings.Add("Descrizione", "Descrizione")
-            tableMapping.ColumnMappings.Add("Anagrafica", "Anagrafica")
-            tableMapping.ColumnMappings.Add("DataInizio", "DataInizio")
-            tableMapping.ColumnMappings.Add("DataFine", "DataFine")
-            tableMapping.ColumnMappings.Add("Predefinito", "Predefinito")
-            tableMapping.ColumnMappings.Add("ModScontiAnag", "ModScontiAnag")
-            Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.InsertCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [din_Listini] ([CodListino], [Descrizione], [Anagrafica], [DataInizi"& _ 

@@ -71,19 +71,6 @@ Namespace ImportDataSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitAdapter()
             Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
-            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
-            tableMapping.SourceTable = "Table"
-            tableMapping.DataSetTable = "din_Listini_Articoli"
-            tableMapping.ColumnMappings.Add("IdListino", "IdListino")
-            tableMapping.ColumnMappings.Add("CodListino", "CodListino")
-            tableMapping.ColumnMappings.Add("CodArt", "CodArt")
-            tableMapping.ColumnMappings.Add("IdAnag", "IdAnag")
-            tableMapping.ColumnMappings.Add("Prezzo", "Prezzo")
-            tableMapping.ColumnMappings.Add("Sconti", "Sconti")
-            tableMapping.ColumnMappings.Add("QtaMin", "QtaMin")
-            tableMapping.ColumnMappings.Add("QtaMax", "QtaMax")
-            tableMapping.ColumnMappings.Add("Um", "Um")
-            Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.InsertCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [din_Listini_Articoli] ([IdListino], [CodListino], [CodArt], [IdAnag"& _ 

@@ -71,25 +71,6 @@ Namespace ImportDataSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitAdapter()
             Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
-            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
-            tableMapping.SourceTable = "Table"
-            tableMapping.DataSetTable = "din_Pagamenti"
-            tableMapping.ColumnMappings.Add("CodPag", "CodPag")
-            tableMapping.ColumnMappings.Add("Descrizione", "Descrizione")
-            tableMapping.ColumnMappings.Add("FineMese", "FineMese")
-            tableMapping.ColumnMappings.Add("Tipo", "Tipo")
-            tableMapping.ColumnMappings.Add("NScad", "NScad")
-            tableMapping.ColumnMappings.Add("Scad1", "Scad1")
-            tableMapping.ColumnMappings.Add("Scad2", "Scad2")
-            tableMapping.ColumnMappings.Add("Scad3", "Scad3")
-            tableMapping.ColumnMappings.Add("Scad4", "Scad4")
-            tableMapping.ColumnMappings.Add("Scad5", "Scad5")
-            tableMapping.ColumnMappings.Add("Scad6", "Scad6")
-            tableMapping.ColumnMappings.Add("Predefinito", "Predefinito")
-            tableMapping.ColumnMappings.Add("CostoAgg", "CostoAgg")
-            tableMapping.ColumnMappings.Add("CodIvaCostoAgg", "CodIvaCostoAgg")
-            tableMapping.ColumnMappings.Add("StatoPredOrd", "StatoPredOrd")
-            Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.InsertCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [din_Pagamenti] ([CodPag], [Descrizione], [FineMese], [Tipo], [NScad"& _ 

@@ -71,13 +71,6 @@ Namespace Import_NuoviDataSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitAdapter()
             Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
-            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
-            tableMapping.SourceTable = "Table"
-            tableMapping.DataSetTable = "din_Anagrafica_Spedizioni_Nuovi"
-            tableMapping.ColumnMappings.Add("IdAnagSped", "IdAnagSped")
-            tableMapping.ColumnMappings.Add("IdSped", "IdSped")
-            tableMapping.ColumnMappings.Add("CodSped", "CodSped")
-            Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.InsertCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [din_Anagrafica_Spedizioni_Nuovi] ([IdAnagSped], [IdSped], [CodSped]"& _ 

@@ -71,12 +71,6 @@ Namespace Import_NuoviDataSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitAdapter()
             Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
-            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
-            tableMapping.SourceTable = "Table"
-            tableMapping.DataSetTable = "din_Ordini_Nuovi"
-            tableMapping.ColumnMappings.Add("IdOrdine", "IdOrdine")
-            tableMapping.ColumnMappings.Add("IdOrd", "IdOrd")
-            Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.InsertCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [din_Ordini_Nuovi] ([IdOrdine], [IdOrd]) VALUES (?, ?)"

@@ -19,8 +19,6 @@ Namespace WelsavioEntDataSetTableAdapters
         
         Private _connection As Global.System.Data.SqlClient.SqlConnection
         
-        Private _transaction As Global.System.Data.SqlClient.SqlTransaction
-        
         Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
         
         Private _clearBeforeFill As Boolean
@@ -75,34 +73,6 @@ Namespace WelsavioEntDataSetTableAdapters
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Friend Property Transaction() As Global.System.Data.SqlClient.SqlTransaction
-            Get
-                Return Me._transaction
-            End Get
-            Set
-                Me._transaction = value
-                Dim i As Integer = 0
-                Do While (i < Me.CommandCollection.Length)
-                    Me.CommandCollection(i).Transaction = Me._transaction
-                    i = (i + 1)
-                Loop
-                If ((Not (Me.Adapter) Is Nothing)  _
-                            AndAlso (Not (Me.Adapter.DeleteCommand) Is Nothing)) Then
-                    Me.Adapter.DeleteCommand.Transaction = Me._transaction
-                End If
-                If ((Not (Me.Adapter) Is Nothing)  _
-                            AndAlso (Not (Me.Adapter.InsertCommand) Is Nothing)) Then
-                    Me.Adapter.InsertCommand.Transaction = Me._transaction
-                End If
-                If ((Not (Me.Adapter) Is Nothing)  _
-                            AndAlso (Not (Me.Adapter.UpdateCommand) Is Nothing)) Then
-                    Me.Adapter.UpdateCommand.Transaction = Me._transaction
-                End If
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlClient.SqlCommand()
             Get
                 If (Me._commandCollection Is Nothing) Then
@@ -127,28 +97,6 @@ Namespace WelsavioEntDataSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitAdapter()
             Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter()
-            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
-            tableMapping.SourceTable = "Table"
-            tableMapping.DataSetTable = "AnagraficaSpedizioni"
-            tableMapping.ColumnMappings.Add("IdCantiere", "IdCantiere")
-            tableMapping.ColumnMappings.Add("IdAnag", "IdAnag")
-            tableMapping.ColumnMappings.Add("Descrizione", "Descrizione")
-            tableMapping.ColumnMappings.Add("Indirizzo", "Indirizzo")
-            tableMapping.ColumnMappings.Add("CAP", "CAP")
-            tableMapping.ColumnMappings.Add("Loc", "Loc")
-            tableMapping.ColumnMappings.Add("Provincia", "Provincia")
-            tableMapping.ColumnMappings.Add("Note", "Note")
-            tableMapping.ColumnMappings.Add("DataInizio", "DataInizio")
-            tableMapping.ColumnMappings.Add("DataFine", "DataFine")
-            tableMapping.ColumnMappings.Add("InUso", "InUso")
-            tableMapping.ColumnMappings.Add("Predefinito", "Predefinito")
-            tableMapping.ColumnMappings.Add("CodNazione", "CodNazione")
-            tableMapping.ColumnMappings.Add("PartitaIVA", "PartitaIVA")
-            tableMapping.ColumnMappings.Add("CodiceFiscale", "CodiceFiscale")
-            tableMapping.ColumnMappings.Add("NumeroTelefono", "NumeroTelefono")
-            tableMapping.ColumnMappings.Add("NumeroFax", "NumeroFax")
-            tableMapping.ColumnMappings.Add("Email", "Email")
-            Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [TP_01_Cantieri] ([IdAnag], [Descrizione], [Indirizzo], [CAP], [Loc]"& _ 

@@ -19,8 +19,6 @@ Namespace WelsavioProDataSetTableAdapters
         
         Private _connection As Global.System.Data.OleDb.OleDbConnection
         
-        Private _transaction As Global.System.Data.OleDb.OleDbTransaction
-        
         Private _commandCollection() As Global.System.Data.OleDb.OleDbCommand
         
         Private _clearBeforeFill As Boolean
@@ -75,34 +73,6 @@ Namespace WelsavioProDataSetTableAdapters
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Friend Property Transaction() As Global.System.Data.OleDb.OleDbTransaction
-            Get
-                Return Me._transaction
-            End Get
-            Set
-                Me._transaction = value
-                Dim i As Integer = 0
-                Do While (i < Me.CommandCollection.Length)
-                    Me.CommandCollection(i).Transaction = Me._transaction
-                    i = (i + 1)
-                Loop
-                If ((Not (Me.Adapter) Is Nothing)  _
-                            AndAlso (Not (Me.Adapter.DeleteCommand) Is Nothing)) Then
-                    Me.Adapter.DeleteCommand.Transaction = Me._transaction
-                End If
-                If ((Not (Me.Adapter) Is Nothing)  _
-                            AndAlso (Not (Me.Adapter.InsertCommand) Is Nothing)) Then
-                    Me.Adapter.InsertCommand.Transaction = Me._transaction
-                End If
-                If ((Not (Me.Adapter) Is Nothing)  _
-                            AndAlso (Not (Me.Adapter.UpdateCommand) Is Nothing)) Then
-                    Me.Adapter.UpdateCommand.Transaction = Me._transaction
-                End If
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected ReadOnly Property CommandCollection() As Global.System.Data.OleDb.OleDbCommand()
             Get
                 If (Me._commandCollection Is Nothing) Then
@@ -127,30 +97,6 @@ Namespace WelsavioProDataSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitAdapter()
             Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
-            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
-            tableMapping.SourceTable = "Table"
-            tableMapping.DataSetTable = "Anagrafica Spedizioni"
-            tableMapping.ColumnMappings.Add("Id anag", "Id anag")
-            tableMapping.ColumnMappings.Add("CodSped", "CodSped")
-            tableMapping.ColumnMappings.Add("Ragione Sociale", "Ragione Sociale")
-            tableMapping.ColumnMappings.Add("Indirizzo", "Indirizzo")
-            tableMapping.ColumnMappings.Add("Cap", "Cap")
-            tableMapping.ColumnMappings.Add("Località", "Località")
-            tableMapping.ColumnMappings.Add("Pr", "Pr")
-            tableMapping.ColumnMappings.Add("Telefono", "Telefono")
-            tableMapping.ColumnMappings.Add("Fax", "Fax")
-            tableMapping.ColumnMappings.Add("Predefinito", "Predefinito")
-            tableMapping.ColumnMappings.Add("Amministrativo", "Amministrativo")
-            tableMapping.ColumnMappings.Add("NoteSped", "NoteSped")
-            tableMapping.ColumnMappings.Add("IdSped", "IdSped")
-            tableMapping.ColumnMappings.Add("SpedVt", "SpedVt")
-            tableMapping.ColumnMappings.Add("SpedNaz", "SpedNaz")
-            tableMapping.ColumnMappings.Add("SpedEmail", "SpedEmail")
-            tableMapping.ColumnMappings.Add("Libero1_Sped", "Libero1_Sped")
-            tableMapping.ColumnMappings.Add("SpedPIva", "SpedPIva")
-            tableMapping.ColumnMappings.Add("NumCivico", "NumCivico")
-            tableMapping.ColumnMappings.Add("CodIdentificativo", "CodIdentificativo")
-            Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.InsertCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [Anagrafica Spedizioni] ([Id anag], [CodSped], [Ragione Sociale], [I"& _ 

@@ -19,8 +19,6 @@ Namespace WelsavioProDataSetTableAdapters
         
         Private _connection As Global.System.Data.OleDb.OleDbConnection
         
-        Private _transaction As Global.System.Data.OleDb.OleDbTransaction
-        
         Private _commandCollection() As Global.System.Data.OleDb.OleDbCommand
         
         Private _clearBeforeFill As Boolean
@@ -75,34 +73,6 @@ Namespace WelsavioProDataSetTableAdapters
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Friend Property Transaction() As Global.System.Data.OleDb.OleDbTransaction
-            Get
-                Return Me._transaction
-            End Get
-            Set
-                Me._transaction = value
-                Dim i As Integer = 0
-                Do While (i < Me.CommandCollection.Length)
-                    Me.CommandCollection(i).Transaction = Me._transaction
-                    i = (i + 1)
-                Loop
-                If ((Not (Me.Adapter) Is Nothing)  _
-                            AndAlso (Not (Me.Adapter.DeleteCommand) Is Nothing)) Then
-                    Me.Adapter.DeleteCommand.Transaction = Me._transaction
-                End If
-                If ((Not (Me.Adapter) Is Nothing)  _
-                            AndAlso (Not (Me.Adapter.InsertCommand) Is Nothing)) Then
-                    Me.Adapter.InsertCommand.Transaction = Me._transaction
-                End If
-                If ((Not (Me.Adapter) Is Nothing)  _
-                            AndAlso (Not (Me.Adapter.UpdateCommand) Is Nothing)) Then
-                    Me.Adapter.UpdateCommand.Transaction = Me._transaction
-                End If
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected ReadOnly Property CommandCollection() As Global.System.Data.OleDb.OleDbCommand()
             Get
                 If (Me._commandCollection Is Nothing) Then
@@ -127,57 +97,6 @@ Namespace WelsavioProDataSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitAdapter()
             Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
-            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
-            tableMapping.SourceTable = "Table"
-            tableMapping.DataSetTable = "Ordini sotto"
-            tableMapping.ColumnMappings.Add("id sottoOrd", "id sottoOrd")
-            tableMapping.ColumnMappings.Add("Ordine", "Ordine")
-            tableMapping.ColumnMappings.Add("Id ord", "Id ord")
-            tableMapping.ColumnMappings.Add("Codart", "Codart")
-            tableMapping.ColumnMappings.Add("Descrizione", "Descrizione")
-            tableMapping.ColumnMappings.Add("Quantità", "Quantità")
-            tableMapping.ColumnMappings.Add("Prezzo", "Prezzo")
-            tableMapping.ColumnMappings.Add("Cod iva", "Cod iva")
-            tableMapping.ColumnMappings.Add("Pdc", "Pdc")
-            tableMapping.ColumnMappings.Add("Sconto1", "Sconto1")
-            tableMapping.ColumnMappings.Add("Sconto2", "Sconto2")
-            tableMapping.ColumnMappings.Add("Consegna", "Consegna")
-            tableMapping.ColumnMappings.Add("Qtà Evasa", "Qtà Evasa")
-            tableMapping.ColumnMappings.Add("Saldato", "Saldato")
-            tableMapping.ColumnMappings.Add("Totriga", "Totriga")
-            tableMapping.ColumnMappings.Add("Provv", "Provv")
-            tableMapping.ColumnMappings.Add("List", "List")
-            tableMapping.ColumnMappings.Add("NoteDescr", "NoteDescr")
-            tableMapping.ColumnMappings.Add("A saldo", "A saldo")
-            tableMapping.ColumnMappings.Add("Q DA EV", "Q DA EV")
-            tableMapping.ColumnMappings.Add("Master", "Master")
-            tableMapping.ColumnMappings.Add("Tratt", "Tratt")
-            tableMapping.ColumnMappings.Add("Sped", "Sped")
-            tableMapping.ColumnMappings.Add("Libero1", "Libero1")
-            tableMapping.ColumnMappings.Add("Libero2", "Libero2")
-            tableMapping.ColumnMappings.Add("Libero3", "Libero3")
-            tableMapping.ColumnMappings.Add("Libero4", "Libero4")
-            tableMapping.ColumnMappings.Add("Libero5", "Libero5")
-            tableMapping.ColumnMappings.Add("Libero6", "Libero6")
-            tableMapping.ColumnMappings.Add("Omaggi", "Omaggi")
-            tableMapping.ColumnMappings.Add("Qtà1", "Qtà1")
-            tableMapping.ColumnMappings.Add("Qtà2", "Qtà2")
-            tableMapping.ColumnMappings.Add("Qtà3", "Qtà3")
-            tableMapping.ColumnMappings.Add("Npezzi", "Npezzi")
-            tableMapping.ColumnMappings.Add("Um", "Um")
-            tableMapping.ColumnMappings.Add("OS_Cdic", "OS_Cdic")
-            tableMapping.ColumnMappings.Add("OS_Comm", "OS_Comm")
-            tableMapping.ColumnMappings.Add("IdSottoContr", "IdSottoContr")
-            tableMapping.ColumnMappings.Add("Sconto3", "Sconto3")
-            tableMapping.ColumnMappings.Add("Sconto4", "Sconto4")
-            tableMapping.ColumnMappings.Add("Imp_RAEE", "Imp_RAEE")
-            tableMapping.ColumnMappings.Add("IdDocTemp", "IdDocTemp")
-            tableMapping.ColumnMappings.Add("IdLotto", "IdLotto")
-            tableMapping.ColumnMappings.Add("Data Conferma", "Data Conferma")
-            tableMapping.ColumnMappings.Add("IdSottoOrigine", "IdSottoOrigine")
-            tableMapping.ColumnMappings.Add("Esito", "Esito")
-            tableMapping.ColumnMappings.Add("EsitoNote", "EsitoNote")
-            Me._adapter.TableMappings.Add(tableMapping)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
