@@ -38,10 +38,12 @@ Public Class Application
                                     ' Exit codes: -1 bad data file path, -2 image configuration,
                                     ' -3 no valid data source.
                                     Shutdown(-2)
+                                    Return
                                 End If
                             Else
                                 MessageBox.Show("Il percorso del file dati di Welsavio non è stato specificato o non è valido.", "Errore percorso file dati", MessageBoxButton.OK, MessageBoxImage.Error)
                                 Shutdown(-1)
+                                Return
                             End If
                         Case "/c"
                             ' Stringa di connessione al db di Welsavio Enterprise
@@ -60,10 +62,12 @@ Public Class Application
                                     Else
                                         MessageBox.Show("Non è stato configurato il percorso archivio immagini in Welsavio, oppure il percorso non è raggiungibile.", "Errore percorso archivio immagini", MessageBoxButton.OK, MessageBoxImage.Error)
                                         Shutdown(-2)
+                                        Return
                                     End If
                                 Else
                                     MessageBox.Show("Non è stato configurato il tipo di immagini da usare come foto grandi.", "Errore configurazione immagini", MessageBoxButton.OK, MessageBoxImage.Error)
                                     Shutdown(-2)
+                                    Return
                                 End If
                             End If
                         Case "/a"
