@@ -29,6 +29,7 @@ Partial Public Class ArticoliWindow
                 articoliListView.Focus()
             End If
         Catch ex As Exception
+            Me.Cursor = Input.Cursors.Arrow
             MessageBox.Show(ex.ToString, "Errore ricerca", MessageBoxButton.OK, MessageBoxImage.Error)
         End Try
     End Sub
