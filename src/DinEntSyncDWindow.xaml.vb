@@ -387,6 +387,7 @@ Partial Public Class SyncWindow
         UpdateProgress(Me.step4ProgressBar, 50)
         Dim Cred As New System.Net.NetworkCredential(Current.Profile.FtpUserName, Current.Profile.FtpPassword)
         ftpClient.Connect(Current.Profile.FtpServer, Current.Profile.FtpPort, Cred, ESSLSupportMode.ClearText, Nothing, Nothing, 0, 0, 0, Nothing)
+        Try
         UpdateProgress(Me.step4ProgressBar, 75)
         ftpClient.SetCurrentDirectory(Current.Profile.FtpInitialPath)
         UpdateProgress(Me.step4ProgressBar, 100)
@@ -435,6 +436,7 @@ Partial Public Class SyncWindow
             Dim ArticoliTA As New WelsavioEntDataSetTableAdapters.ArticoliTableAdapter()
             ArticoliTA.Connection.ConnectionString = Profile.ConnectionString
             ArticoliTA.Connection.Open()
+            Try
             Sito_ArticoliTableT = ArticoliTA.GetData_ImmaginiModificate()
 
             UpdateMinimum(Me.step6ProgressBar, 0)
@@ -445,6 +447,7 @@ Partial Public Class SyncWindow
             StepCount = 0
             For Each ArticoliRow As WelsavioEntDataSet.ArticoliRow In Sito_ArticoliTableT
                 Dim FilePath As String
+                Dim Caricato As Boolean = True
                 UpdateProgress(Me.step6ProgressBar, StepCount)
 
                 ' Vado alla cartella delle immagini grandi
@@ -475,6 +478,7 @@ Partial Public Class SyncWindow
                             ftpClient.PutFile(FilePath, Path.GetFileName(FilePath))
                         Catch ex As Exception
                             MessageBox.Show(ex.Message, "Errore pubblicazione " & FilePath, MessageBoxButton.OK, MessageBoxImage.Warning)
+                            Caricato = False
                         End Try
                     Else
                         If Not Current.Profile.FtpInitialPath.StartsWith("/") Then
@@ -487,9 +491,9 @@ Partial Public Class SyncWindow
                     FilePath = SyncUtil.PercorsoImmagineArticolo(ArticoliRow.Codart, SyncUtil.TipoImmagini.Medie, c)
                     If File.Exists(FilePath) Then
                         If Not Current.Profile.FtpInitialPath.StartsWith("/") Then
-                            ftpClient.SetCurrentDirectory("/" & Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath)
+                            ftpClient.SetCurrentDirectory("/" & Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
                         Else
-                            ftpClient.SetCurrentDirectory(Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath)
+                            ftpClient.SetCurrentDirectory(Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
                         End If
                         Dim NewDirs As String = Path.GetDirectoryName(FilePath.Substring(Path.Combine(Current.Profile.BasePath, "Images").Length + 1)).Replace("\", "/")
                         If Not String.IsNullOrEmpty(NewDirs) Then
@@ -507,15 +511,16 @@ Partial Public Class SyncWindow
                             ftpClient.PutFile(FilePath, Path.GetFileName(FilePath))
                         Catch ex As Exception
                             MessageBox.Show(ex.Message, "Errore pubblicazione " & FilePath, MessageBoxButton.OK, MessageBoxImage.Warning)
+                            Caricato = False
                         End Try
                     End If
 
                     FilePath = SyncUtil.PercorsoImmagineArticolo(ArticoliRow.Codart, SyncUtil.TipoImmagini.Grandi, c)
                     If File.Exists(FilePath) Then
                         If Not Current.Profile.FtpInitialPath.StartsWith("/") Then
-                            ftpClient.SetCurrentDirectory("/" & Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath)
+                            ftpClient.SetCurrentDirectory("/" & Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
                         Else
-                            ftpClient.SetCurrentDirectory(Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath)
+                            ftpClient.SetCurrentDirectory(Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
                         End If
                         Dim NewDirs As String = Path.GetDirectoryName(FilePath.Substring(Path.Combine(Current.Profile.BasePath, "Images").Length + 1)).Replace("\", "/")
                         If Not String.IsNullOrEmpty(NewDirs) Then
@@ -533,13 +538,16 @@ Partial Public Class SyncWindow
                             ftpClient.PutFile(FilePath, Path.GetFileName(FilePath))
                         Catch ex As Exception
                             MessageBox.Show(ex.Message, "Errore pubblicazione " & FilePath, MessageBoxButton.OK, MessageBoxImage.Warning)
+                            Caricato = False
                         End Try
                     End If
                 Next
-                ArticoliTA.ImpostaAggiornamentoImmagini(False, ArticoliRow.Codart)
+                If Caricato Then ArticoliTA.ImpostaAggiornamentoImmagini(False, ArticoliRow.Codart)
                 StepCount += 1
             Next
+            Finally
             ArticoliTA.Connection.Close()
+            End Try
             ArticoliTA.Dispose()
 
             Sito_ArticoliTableT.Dispose()
@@ -547,9 +555,11 @@ Partial Public Class SyncWindow
 
             Me.Finish(Me.step6ProgressBar)
 
-            ftpClient.Close()
             Finish(Me.step7ProgressBar)
         End If
+        Finally
+            ftpClient.Close()
+        End Try
 
         Dim webServiceUri As String = Profile.SiteURL
         If Not webServiceUri.EndsWith("/") Then webServiceUri &= "/"
