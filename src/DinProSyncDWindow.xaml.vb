@@ -300,6 +300,7 @@ Public Class DinProSyncDWindow
 		UpdateProgress(step4ProgressBar, 50)
 		Dim Credenziali As New System.Net.NetworkCredential(Current.Profile.FtpUserName, Current.Profile.FtpPassword)
 		ftps.Connect(Current.Profile.FtpServer, Current.Profile.FtpPort, Credenziali, AlexPilotti.FTPS.Client.ESSLSupportMode.ClearText, Nothing, Nothing, 0, 0, 0, Nothing)
+		Try
 		UpdateProgress(step4ProgressBar, 75)
 		ftps.SetCurrentDirectory(Current.Profile.FtpInitialPath)
 		UpdateProgress(step4ProgressBar, 100)
@@ -318,6 +319,7 @@ Public Class DinProSyncDWindow
 		Dim ArticoliTableAdapter As New WelsavioProDataSetTableAdapters.ArticoliTableAdapter
 		ArticoliTableAdapter.Connection.ConnectionString = Profile.ConnectionString
 		ArticoliTableAdapter.Connection.Open()
+		Try
 		Dim ArticoliCaricati As WelsavioProDataSet.ArticoliDataTable = ArticoliTableAdapter.GetData_ImmaginiModificate()
 		UpdateMinimum(step6ProgressBar, 0)
 		UpdateMaximum(step6ProgressBar, ArticoliCaricati.Count)
@@ -330,6 +332,7 @@ Public Class DinProSyncDWindow
 			Dim vCartelle() As String
 			Dim Indice As Integer
 			Dim IndiceMassimo As Integer = SyncUtil.IndiceMassimoImmagine(ArticoloCaricato.Codart)
+			Dim ErroreImmagini As Boolean = False
 			For Indice = 0 To IndiceMassimo
 				PercorsoFileImmagine = SyncUtil.PercorsoImmagineArticolo(ArticoloCaricato.Codart, SyncUtil.TipoImmagini.Piccole, Indice)
 				If IO.File.Exists(PercorsoFileImmagine) Then
@@ -354,6 +357,7 @@ Public Class DinProSyncDWindow
 						ftps.PutFile(PercorsoFileImmagine, IO.Path.GetFileName(PercorsoFileImmagine))
 					Catch ex As Exception
 						System.Windows.MessageBox.Show(ex.Message, "Errore pubblicazione " & PercorsoFileImmagine, System.Windows.MessageBoxButton.OK, System.Windows.MessageBoxImage.Exclamation)
+						ErroreImmagini = True
 					End Try
 				Else
 					If Not Current.Profile.FtpInitialPath.StartsWith("/") Then
@@ -366,9 +370,9 @@ Public Class DinProSyncDWindow
 				PercorsoFileImmagine = SyncUtil.PercorsoImmagineArticolo(ArticoloCaricato.Codart, SyncUtil.TipoImmagini.Medie, Indice)
 				If IO.File.Exists(PercorsoFileImmagine) Then
 					If Not Current.Profile.FtpInitialPath.StartsWith("/") Then
-						ftps.SetCurrentDirectory("/" & Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath)
+						ftps.SetCurrentDirectory("/" & Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
 					Else
-						ftps.SetCurrentDirectory(Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath)
+						ftps.SetCurrentDirectory(Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
 					End If
 					NCartella = IO.Path.GetDirectoryName(PercorsoFileImmagine.Substring(IO.Path.Combine(Current.Profile.BasePath, "Images").Length + 1)).Replace("\", "/")
 					If Not String.IsNullOrEmpty(NCartella) Then
@@ -386,15 +390,16 @@ Public Class DinProSyncDWindow
 						ftps.PutFile(PercorsoFileImmagine, IO.Path.GetFileName(PercorsoFileImmagine))
 					Catch ex As Exception
 						System.Windows.MessageBox.Show(ex.Message, "Errore pubblicazione " & PercorsoFileImmagine, System.Windows.MessageBoxButton.OK, System.Windows.MessageBoxImage.Exclamation)
+						ErroreImmagini = True
 					End Try
 				End If
 
 				PercorsoFileImmagine = SyncUtil.PercorsoImmagineArticolo(ArticoloCaricato.Codart, SyncUtil.TipoImmagini.Grandi, Indice)
 				If IO.File.Exists(PercorsoFileImmagine) Then
 					If Not Current.Profile.FtpInitialPath.StartsWith("/") Then
-						ftps.SetCurrentDirectory("/" & Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath)
+						ftps.SetCurrentDirectory("/" & Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
 					Else
-						ftps.SetCurrentDirectory(Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath)
+						ftps.SetCurrentDirectory(Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
 					End If
 					NCartella = IO.Path.GetDirectoryName(PercorsoFileImmagine.Substring(IO.Path.Combine(Current.Profile.BasePath, "Images").Length + 1)).Replace("\", "/")
 					If Not String.IsNullOrEmpty(NCartella) Then
@@ -412,17 +417,22 @@ Public Class DinProSyncDWindow
 						ftps.PutFile(PercorsoFileImmagine, IO.Path.GetFileName(PercorsoFileImmagine))
 					Catch ex As Exception
 						System.Windows.MessageBox.Show(ex.Message, "Errore pubblicazione " & PercorsoFileImmagine, System.Windows.MessageBoxButton.OK, System.Windows.MessageBoxImage.Exclamation)
+						ErroreImmagini = True
 					End Try
 				End If
 			Next
-			ArticoliTableAdapter.ImpostaAggiornamentoImmagini(False, ArticoloCaricato.Codart)
+			If Not ErroreImmagini Then ArticoliTableAdapter.ImpostaAggiornamentoImmagini(False, ArticoloCaricato.Codart)
 			Counter += 1
 		Next
-		ArticoliTableAdapter.Connection.Close()
-		ArticoliTableAdapter.Dispose()
 		ArticoliCaricati.Dispose()
+		Finally
+		ArticoliTableAdapter.Connection.Close()
+		End Try
+		ArticoliTableAdapter.Dispose()
 		Finish(step6ProgressBar)
+		Finally
 		ftps.Close()
+		End Try
 
 		Finish(step7ProgressBar)
 
