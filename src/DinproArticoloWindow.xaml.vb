@@ -412,9 +412,9 @@ Public Class ArticleWindow
                             imArticoloRow.PercorsoGrandi = Util.DefaultImagePath
                     End Select
 
-                    Dim newFile As New FileStream(destPath, FileMode.Create)
-                    newImage.Save(newFile)
-                    newFile.Close()
+                    Using newFile As New FileStream(destPath, FileMode.Create)
+                        newImage.Save(newFile)
+                    End Using
 
                     ' Eventuale impostazione del percorso nella tabella delle immagini
                     Select Case TipoDestinazione
@@ -522,9 +522,9 @@ Public Class ArticleWindow
                 End Select
 
 
-                Dim newFile As New FileStream(destPath, FileMode.Create)
-                newImage.Save(newFile)
-                newFile.Close()
+                Using newFile As New FileStream(destPath, FileMode.Create)
+                    newImage.Save(newFile)
+                End Using
 
                 ' Aggiornamento del percorso
                 Select Case Tipo
