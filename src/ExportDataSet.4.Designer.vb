@@ -263,8 +263,8 @@ Partial Public Class ExportDataSet
         Public Property UserId() As System.Guid
             Get
                 Dim value As Object = Me(Me.tabledin_Anagrafica.UserIdColumn)
-                If (value Is Nothing) Then
-                    Return Nothing
+                If (value Is Global.System.DBNull.Value) Then
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'UserId' nella tabella 'din_Anagrafica' è DBNull.", Nothing)
                 Else
                     Return CType(value,Global.System.Guid)
                 End If
