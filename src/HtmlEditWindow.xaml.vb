@@ -21,15 +21,23 @@ Partial Public Class HtmlEditorWindow
 	End Property
 
 	''' <summary>
-	''' Setting DialogResult closes a window opened with ShowDialog; on one opened with Show it
-	''' throws InvalidOperationException.
+	''' Setting DialogResult closes a window opened with ShowDialog; one opened with Show, where
+	''' it throws InvalidOperationException, is closed directly.
 	''' </summary>
 	Private Sub OkButton_Click(sender As Object, e As RoutedEventArgs)
-		Me.DialogResult = True
+		Try
+			Me.DialogResult = True
+		Catch ex As InvalidOperationException
+			Me.Close()
+		End Try
 	End Sub
 
 	Private Sub CancelButton_Click(sender As Object, e As RoutedEventArgs)
-		Me.DialogResult = False
+		Try
+			Me.DialogResult = False
+		Catch ex As InvalidOperationException
+			Me.Close()
+		End Try
 	End Sub
 
 	Public Sub New()
