@@ -43,6 +43,7 @@ Public Class ProductSyncWindow
         SyncTableChecksumsAdapter.Connection.ConnectionString = Profile.SyncDBConnectionString
         Dim sync As New SyncDBDataSet
 
+        Try
         SyncTableChecksumsAdapter.Connection.Open()
         TabellaGenericaTableAdapter.Connection.Open()
         Tabella_ivaTableAdapter.Connection.Open()
@@ -300,7 +301,7 @@ Public Class ProductSyncWindow
             UpdateProgress(buildFileProgressBar, iProgresso)
 
             ' codart
-            sb.Append(wrapOpen + RowZenArticoli.Codart + wrapOpen + fieldSeparator)
+            sb.Append(wrapOpen + RowZenArticoli.Codart.Replace(wrapClose, escapedWrapClose) + wrapOpen + fieldSeparator)
 
             ' Immagine
             If File.Exists(SyncUtil.PercorsoImmagineArticolo(RowZenArticoli.Codart, SyncUtil.TipoImmagini.Piccole, 0)) Then
@@ -468,6 +469,7 @@ Public Class ProductSyncWindow
         UpdateMinimum(connectProgressBar, 0)
         UpdateMaximum(connectProgressBar, 100)
         Dim FTPClient As FTPSClient = New FTPSClient
+        Try
         UpdateProgress(connectProgressBar, 50)
         cred = New Net.NetworkCredential( _
             Current.Profile.FtpUserName, _
@@ -497,6 +499,10 @@ Public Class ProductSyncWindow
         FTPClient.PutFile(targetFilePath, GetFileName(targetFilePath))
         UpdateProgress(uploadFileProgressBar, 1)
         FTPClient.Close()
+        Catch
+            FTPClient.Dispose()
+            Throw
+        End Try
 
         ImageTableAdapter.Connection.Open()
         Articoli = ImageTableAdapter.GetData_ImmaginiModificate()
@@ -541,6 +547,7 @@ Public Class ProductSyncWindow
                 cred, _
                 ESSLSupportMode.ClearText)
 
+            Dim codartFalliti As New HashSet(Of String)
             For Each FtpImage In FtpImages
                 UpdateProgress(uploadImagesProgressBar, iProgresso)
 
@@ -568,12 +575,15 @@ Public Class ProductSyncWindow
                     FTPClient.PutFile(FtpImage.PercorsoLocale, GetFileName(FtpImage.PercorsoLocale))
                 Catch ex As Exception
                     MessageBox.Show(ex.Message, "Errore pubblicazione " + GetFileName(FtpImage.PercorsoLocale), MessageBoxButton.OK, MessageBoxImage.Exclamation)
+                    codartFalliti.Add(FtpImage.Codart)
                 End Try
 
-                ImageTableAdapter.ImpostaAggiornamentoImmagini(CType(False, Boolean?), FtpImage.Codart)
 
                 iProgresso += 1
 
+            Next
+            For Each FtpImage In FtpImages
+                If Not codartFalliti.Contains(FtpImage.Codart) Then ImageTableAdapter.ImpostaAggiornamentoImmagini(CType(False, Boolean?), FtpImage.Codart)
             Next
             FTPClient.Close()
         End If
@@ -614,6 +624,13 @@ Public Class ProductSyncWindow
 
         '	Dispose delle strutture non gestite accessorie
         FTPClient.Dispose()
+        Catch
+            SyncTableChecksumsAdapter.Connection.Close()
+            TabellaGenericaTableAdapter.Connection.Close()
+            Tabella_ivaTableAdapter.Connection.Close()
+            ImageTableAdapter.Connection.Close()
+            Throw
+        End Try
 #End Region
 
     End Sub
