@@ -341,11 +341,10 @@ Public Class SyncProfile
     ''' connection is opened before any read, so callers must be ready for exceptions.
     ''' </summary>
     Private Sub LoadPropertiesFromAccessDb()
-        Dim cn As New OleDb.OleDbConnection(p_ConnectionString)
+        Using cn As New OleDb.OleDbConnection(p_ConnectionString), cmd As New OleDb.OleDbCommand("SELECT * FROM [Tabella Generica] WHERE (Tipo = 126)", cn)
         cn.Open()
-        Dim cmd As New OleDb.OleDbCommand("SELECT * FROM [Tabella Generica] WHERE (Tipo = 126)", cn)
         cmd.CommandType = CommandType.Text
-        Dim dr As OleDb.OleDbDataReader = cmd.ExecuteReader()
+        Using dr As OleDb.OleDbDataReader = cmd.ExecuteReader()
         If dr.Read Then
             Dim ordinal As Integer = dr.GetOrdinal("classificazione")
             If Not dr.IsDBNull(ordinal) Then
@@ -423,17 +422,18 @@ Public Class SyncProfile
         End If
         dr.Close()
         cn.Close()
+        End Using
+        End Using
     End Sub
     ''' <summary>
     ''' This mirrors LoadPropertiesFromAccessDb against the SQL Server table, with one addition:
     ''' column n3 is read.
     ''' </summary>
     Private Sub LoadPropertiesFromSqlDb()
-        Dim cn As New SqlClient.SqlConnection(p_ConnectionString)
+        Using cn As New SqlClient.SqlConnection(p_ConnectionString), cmd As New SqlClient.SqlCommand("SELECT * FROM [T0 Generica] WHERE (Tipo = 126)", cn)
         cn.Open()
-        Dim cmd As New SqlClient.SqlCommand("SELECT * FROM [T0 Generica] WHERE (Tipo = 126)", cn)
         cmd.CommandType = CommandType.Text
-        Dim dr As SqlClient.SqlDataReader = cmd.ExecuteReader()
+        Using dr As SqlClient.SqlDataReader = cmd.ExecuteReader()
         If dr.Read Then
             Dim ordinal As Integer = dr.GetOrdinal("classificazione")
             If Not dr.IsDBNull(ordinal) Then
@@ -506,6 +506,8 @@ Public Class SyncProfile
         End If
         dr.Close()
         cn.Close()
+        End Using
+        End Using
     End Sub
     ''' <summary>
     ''' With an empty connection string nothing is loaded and all current values stay. ProgramType
