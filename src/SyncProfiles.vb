@@ -151,9 +151,10 @@ Public Class SyncProfiles
     End Sub
     Public Overloads Function Remove(item As SyncProfile) As Boolean
         RimuoviDalRegistro(item)
-        MyBase.Remove(item)
+        Dim removed As Boolean = MyBase.Remove(item)
         Dim args As New Collections.Specialized.NotifyCollectionChangedEventArgs(Collections.Specialized.NotifyCollectionChangedAction.Reset)
         RaiseEvent CollectionChanged(Me, args)
+        Return removed
     End Function
     Public Overloads Sub Insert(index As Integer, item As SyncProfile)
         AggiungiAlRegistro(item)

@@ -58,7 +58,7 @@ Public Class SyncProfilesTests
         profiles.UpdateProfile(profiles(name))
         Assert.Equal("saved", Reloaded(name).FtpServer)
 
-        profiles.Remove(profiles(name))
+        Assert.True(profiles.Remove(profiles(name)))
         Assert.Null(profiles(name))
         Assert.Null(Reloaded(name))
     End Sub
