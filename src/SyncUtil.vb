@@ -147,7 +147,7 @@ Public Class SyncUtil
             ta.Connection.ConnectionString = Current.Profile.ConnectionString
             Dim adt As WelsavioProDataSet.ArticoliDataTable = ta.GetDataByCodart(Codart)
 
-            If adt.Count > 0 AndAlso Not adt(0).IsCodcatNull Then
+            If adt.Count > 0 AndAlso Not adt(0).IsCodcatNull AndAlso adt(0).Codcat.Length >= 2 Then
 
                 Dim ta2 As New WelsavioProDataSetTableAdapters.Cat_mercTableAdapter
                 ta2.Connection.ConnectionString = Current.Profile.ConnectionString
@@ -283,7 +283,9 @@ Public Class SyncUtil
 
             Result = New Category
             Result.Codcat = c3.Codcat
-            Result.Descrizione = c1.Descrizione & "^" & c2.Descrizione & "^" & c3.Descrizione
+            ' A missing level takes the description of the next deeper level found.
+            Dim d2 As String = If(c2 IsNot Nothing, c2.Descrizione, c3.Descrizione)
+            Result.Descrizione = If(c1 IsNot Nothing, c1.Descrizione, d2) & "^" & d2 & "^" & c3.Descrizione
 
         ElseIf c2 IsNot Nothing Then
 
