@@ -151,10 +151,10 @@ Public Class Util
         If Sconto3 IsNot Nothing Then
             If Moltiplica Then
                 If Result = "0" Then
-                    ' Discounts 3 and 4 are not rounded, unlike 1 and 2.
-                    Result = Sconto3 * 100
+                    ' Without Moltiplica, discounts 3 and 4 are not rounded, unlike 1 and 2.
+                    Result = Math.Round(Sconto3.Value * 100, 2)
                 Else
-                    Result &= "+" & Sconto3 * 100
+                    Result &= "+" & Math.Round(Sconto3.Value * 100, 2)
                 End If
             Else
                 If Result = "0" Then
@@ -170,9 +170,9 @@ Public Class Util
         If Sconto4 IsNot Nothing Then
             If Moltiplica Then
                 If Result = "0" Then
-                    Result = Sconto4 * 100
+                    Result = Math.Round(Sconto4.Value * 100, 2)
                 Else
-                    Result &= "+" & Sconto4 * 100
+                    Result &= "+" & Math.Round(Sconto4.Value * 100, 2)
                 End If
             Else
                 If Result = "0" Then
