@@ -752,9 +752,9 @@ Partial Public Class SyncWindow
                     Dim newJpegEncoder As New JpegBitmapEncoder()
                     newJpegEncoder.QualityLevel = 75
                     newJpegEncoder.Frames.Add(newJpeg)
-                    Dim fs As New FileStream(destinationFilePath, FileMode.Create)
-                    newJpegEncoder.Save(fs)
-                    fs.Close()
+                    Using fs As New FileStream(destinationFilePath, FileMode.Create)
+                        newJpegEncoder.Save(fs)
+                    End Using
 
                     ' Salva immagini RISOLUZIONE MEDIA
                     destinationFilePath = SyncUtil.PercorsoImmagineArticolo(fotoDaCopiareRow.Codart, SyncUtil.TipoImmagini.Medie, indiceImmagine)
@@ -767,9 +767,9 @@ Partial Public Class SyncWindow
                     newJpegEncoder = New JpegBitmapEncoder()
                     newJpegEncoder.QualityLevel = 75
                     newJpegEncoder.Frames.Add(newJpeg)
-                    fs = New FileStream(destinationFilePath, FileMode.Create)
-                    newJpegEncoder.Save(fs)
-                    fs.Close()
+                    Using fs As New FileStream(destinationFilePath, FileMode.Create)
+                        newJpegEncoder.Save(fs)
+                    End Using
 
                     ' Salva immagini RISOLUZIONE PICCOLA
                     destinationFilePath = SyncUtil.PercorsoImmagineArticolo(fotoDaCopiareRow.Codart, SyncUtil.TipoImmagini.Piccole, indiceImmagine)
@@ -782,9 +782,9 @@ Partial Public Class SyncWindow
                     newJpegEncoder = New JpegBitmapEncoder()
                     newJpegEncoder.QualityLevel = 75
                     newJpegEncoder.Frames.Add(newJpeg)
-                    fs = New FileStream(destinationFilePath, FileMode.Create)
-                    newJpegEncoder.Save(fs)
-                    fs.Close()
+                    Using fs As New FileStream(destinationFilePath, FileMode.Create)
+                        newJpegEncoder.Save(fs)
+                    End Using
 
                     File.Delete(SourceCopy)
                 End If
