@@ -252,7 +252,7 @@ Namespace WelsavioProDataSetTableAdapters
                 Me.Adapter.SelectCommand.Parameters(0).Value = CType(Descrizione,String)
             End If
             If (Param4 Is Nothing) Then
-                Throw New Global.System.ArgumentNullException("Param4")
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
             Else
                 Me.Adapter.SelectCommand.Parameters(1).Value = CType(Param4,String)
             End If
@@ -275,7 +275,7 @@ Namespace WelsavioProDataSetTableAdapters
                 Me.Adapter.SelectCommand.Parameters(0).Value = CType(Descrizione,String)
             End If
             If (Param4 Is Nothing) Then
-                Throw New Global.System.ArgumentNullException("Param4")
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
             Else
                 Me.Adapter.SelectCommand.Parameters(1).Value = CType(Param4,String)
             End If
