@@ -748,7 +748,7 @@ Partial Public Class SyncWindow
                     Dim destinationFilePath As String = SyncUtil.PercorsoImmagineArticolo(fotoDaCopiareRow.Codart, SyncUtil.TipoImmagini.Grandi, indiceImmagine)
                     Dim originalJpeg As BitmapFrame = CType(BitmapDecoder.Create(New Uri(SourceCopy), BitmapCreateOptions.PreservePixelFormat, BitmapCacheOption.OnLoad), JpegBitmapDecoder).Frames(0)
                     Dim newJpeg As BitmapFrame = Nothing
-                    newJpeg = ImageUtil.ScadeFixedSize(originalJpeg, Current.Profile.LargeImageWidth, Current.Profile.LargeImageHeight)
+                    newJpeg = ImageUtil.ScaleFixedSize(originalJpeg, Current.Profile.LargeImageWidth, Current.Profile.LargeImageHeight)
                     Dim newJpegEncoder As New JpegBitmapEncoder()
                     newJpegEncoder.QualityLevel = 75
                     newJpegEncoder.Frames.Add(newJpeg)
@@ -763,7 +763,7 @@ Partial Public Class SyncWindow
                     If Not Directory.Exists(DirName) Then
                         Directory.CreateDirectory(DirName)
                     End If
-                    newJpeg = ImageUtil.ScadeFixedSize(originalJpeg, Current.Profile.MediumImageWidth, Current.Profile.MediumImageHeight)
+                    newJpeg = ImageUtil.ScaleFixedSize(originalJpeg, Current.Profile.MediumImageWidth, Current.Profile.MediumImageHeight)
                     newJpegEncoder = New JpegBitmapEncoder()
                     newJpegEncoder.QualityLevel = 75
                     newJpegEncoder.Frames.Add(newJpeg)
@@ -778,7 +778,7 @@ Partial Public Class SyncWindow
                     If Not Directory.Exists(DirName) Then
                         Directory.CreateDirectory(DirName)
                     End If
-                    newJpeg = ImageUtil.ScadeFixedSize(originalJpeg, Current.Profile.SmallImageWidth, Current.Profile.SmallImageHeight)
+                    newJpeg = ImageUtil.ScaleFixedSize(originalJpeg, Current.Profile.SmallImageWidth, Current.Profile.SmallImageHeight)
                     newJpegEncoder = New JpegBitmapEncoder()
                     newJpegEncoder.QualityLevel = 75
                     newJpegEncoder.Frames.Add(newJpeg)

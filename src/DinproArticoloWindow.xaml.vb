@@ -374,11 +374,11 @@ Public Class ArticleWindow
                     ' ====================
                     Select Case TipoDestinazione
                         Case SyncUtil.TipoImmagini.Piccole
-                            scaledImage = ImageUtil.ScadeFixedSize(srcImage, Current.Profile.SmallImageWidth, Current.Profile.SmallImageHeight)
+                            scaledImage = ImageUtil.ScaleFixedSize(srcImage, Current.Profile.SmallImageWidth, Current.Profile.SmallImageHeight)
                         Case SyncUtil.TipoImmagini.Medie
-                            scaledImage = ImageUtil.ScadeFixedSize(srcImage, Current.Profile.MediumImageWidth, Current.Profile.MediumImageHeight)
+                            scaledImage = ImageUtil.ScaleFixedSize(srcImage, Current.Profile.MediumImageWidth, Current.Profile.MediumImageHeight)
                         Case SyncUtil.TipoImmagini.Grandi
-                            scaledImage = ImageUtil.ScadeFixedSize(srcImage, Current.Profile.LargeImageWidth, Current.Profile.LargeImageHeight)
+                            scaledImage = ImageUtil.ScaleFixedSize(srcImage, Current.Profile.LargeImageWidth, Current.Profile.LargeImageHeight)
                     End Select
 
                     ' Salviamo l'immagine scalata
@@ -485,11 +485,11 @@ Public Class ArticleWindow
                 ' ====================
                 Select Case Tipo
                     Case SyncUtil.TipoImmagini.Piccole
-                        scaledImage = ImageUtil.ScadeFixedSize(srcImage, Current.Profile.SmallImageWidth, Current.Profile.SmallImageHeight)
+                        scaledImage = ImageUtil.ScaleFixedSize(srcImage, Current.Profile.SmallImageWidth, Current.Profile.SmallImageHeight)
                     Case SyncUtil.TipoImmagini.Medie
-                        scaledImage = ImageUtil.ScadeFixedSize(srcImage, Current.Profile.MediumImageWidth, Current.Profile.MediumImageHeight)
+                        scaledImage = ImageUtil.ScaleFixedSize(srcImage, Current.Profile.MediumImageWidth, Current.Profile.MediumImageHeight)
                     Case SyncUtil.TipoImmagini.Grandi
-                        scaledImage = ImageUtil.ScadeFixedSize(srcImage, Current.Profile.LargeImageWidth, Current.Profile.LargeImageHeight)
+                        scaledImage = ImageUtil.ScaleFixedSize(srcImage, Current.Profile.LargeImageWidth, Current.Profile.LargeImageHeight)
                 End Select
 
                 ' Salviamo l'immagine scalata

@@ -24,7 +24,7 @@ Public Class ImageUtil
 	''' <param name="Width">La larghezza massima</param>
 	''' <param name="Height">L'altezza massima</param>
 	''' <returns>Restituisce una frame scalata con le dimensioni indicate</returns>
-	Public Shared Function ScadeFixedSize(ByVal frame As BitmapFrame, ByVal Width As Integer, ByVal Height As Integer) As BitmapFrame
+	Public Shared Function ScaleFixedSize(ByVal frame As BitmapFrame, ByVal Width As Integer, ByVal Height As Integer) As BitmapFrame
 		' frame.Width and Height are in device-independent units, which are pixels at 96 dpi,
 		' and are rounded here to whole units.
 		Dim framewidth As Integer = CInt(frame.Width)
