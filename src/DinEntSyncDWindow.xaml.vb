@@ -351,7 +351,7 @@ Partial Public Class SyncWindow
                                         If(swt01_clientiRow.IsIndirizzoNull, Nothing, swt01_clientiRow.Indirizzo), If(swt01_clientiRow.IsCAPNull, Nothing, swt01_clientiRow.CAP), _
                                         If(swt01_clientiRow.IsLocalitàNull, Nothing, swt01_clientiRow.Località), If(swt01_clientiRow.IsProvinciaNull, Nothing, swt01_clientiRow.Provincia), If(swt01_clientiRow.IsPartitaIVANull, Nothing, swt01_clientiRow.PartitaIVA), If(swt01_clientiRow.IsCodiceFiscaleNull, Nothing, swt01_clientiRow.CodiceFiscale), If(swt01_clientiRow.IsNumeroTelefonoNull, Nothing, swt01_clientiRow.NumeroTelefono), _
                                         If(swt01_clientiRow.IsNumeroFaxNull, Nothing, swt01_clientiRow.NumeroFax), If(swt01_clientiRow.IsCellNull, Nothing, swt01_clientiRow.Cell), If(swt01_clientiRow.IsInternetNull, Nothing, swt01_clientiRow.Internet), If(swt01_clientiRow.IsEMAILNull, Nothing, swt01_clientiRow.EMAIL.Tronca(50)), swt01_clientiRow.CodPag, If(swt01_clientiRow.IsCodIvaNull, Nothing, swt01_clientiRow.CodIva), _
-                                        If(swt01_clientiRow.IsNotaNull, Nothing, swt01_clientiRow.Nota), If(swt01_clientiRow.IsListinoNull, Nothing, swt01_clientiRow.Listino), CStr(0), CStr(0), If(swt01_clientiRow.IsCodagNull, Nothing, swt01_clientiRow.Codag))
+                                        If(swt01_clientiRow.IsNotaNull, Nothing, swt01_clientiRow.Nota), If(swt01_clientiRow.IsListinoNull, Nothing, swt01_clientiRow.Listino), "0", "0", If(swt01_clientiRow.IsCodagNull, Nothing, swt01_clientiRow.Codag))
         Next
         Sito_AnagraficaTA.Connection.Close()
 

@@ -53,7 +53,7 @@ Public Class ImageUtil
 		' factor, so the result is numerator by denominator pixels. For example, a 600x450 px
 		' frame at 72 dpi is 800x600 units; with 200x200 the ratio is 0.25, the X factor is
 		' 0.25*96/72, about 0.333, and the result is 200x150 px.
-		Return DirectCast(BitmapFrame.Create(New TransformedBitmap(frame, New ScaleTransform(numerator / frame.Width * 96 / frame.DpiX, denominator / frame.Height * 96 / frame.DpiY, 0, 0))), BitmapFrame)
+		Return BitmapFrame.Create(New TransformedBitmap(frame, New ScaleTransform(numerator / frame.Width * 96 / frame.DpiX, denominator / frame.Height * 96 / frame.DpiY, 0, 0)))
 		' 2015 04 20 Modifica inserita per creare immagini con risoluzione standard 96 dpi
 	End Function
 

@@ -583,7 +583,7 @@ Public Class ProductSyncWindow
 
             Next
             For Each FtpImage In FtpImages
-                If Not codartFalliti.Contains(FtpImage.Codart) Then ImageTableAdapter.ImpostaAggiornamentoImmagini(CType(False, Boolean?), FtpImage.Codart)
+                If Not codartFalliti.Contains(FtpImage.Codart) Then ImageTableAdapter.ImpostaAggiornamentoImmagini(False, FtpImage.Codart)
             Next
             FTPClient.Close()
         End If
