@@ -388,175 +388,175 @@ Partial Public Class SyncWindow
         Dim Cred As New System.Net.NetworkCredential(Current.Profile.FtpUserName, Current.Profile.FtpPassword)
         ftpClient.Connect(Current.Profile.FtpServer, Current.Profile.FtpPort, Cred, ESSLSupportMode.ClearText, Nothing, Nothing, 0, 0, 0, Nothing)
         Try
-        UpdateProgress(Me.step4ProgressBar, 75)
-        ftpClient.SetCurrentDirectory(Current.Profile.FtpInitialPath)
-        UpdateProgress(Me.step4ProgressBar, 100)
+            UpdateProgress(Me.step4ProgressBar, 75)
+            ftpClient.SetCurrentDirectory(Current.Profile.FtpInitialPath)
+            UpdateProgress(Me.step4ProgressBar, 100)
 
-        UpdateMinimum(Me.step5ProgressBar, 0)
-        UpdateMaximum(Me.step5ProgressBar, 1)
-        If Not Current.Profile.FtpInitialPath.StartsWith("/") Then
-            ftpClient.SetCurrentDirectory("/" & Current.Profile.FtpInitialPath & "/" & "App_Data")
-        Else
-            ftpClient.SetCurrentDirectory(Current.Profile.FtpInitialPath & "/" & "App_Data")
-        End If
-        ftpClient.SetTransferMode(ETransferMode.Binary)
-        ftpClient.PutFile(Profile.ImportDBPath, Path.GetFileName(Profile.ImportDBPath))
-        UpdateProgress(Me.step5ProgressBar, 1)
-
-        If Not StopTest Then
-            Dim dati_AziendaTA As New WelsavioEntDataSetTableAdapters.Dati_AziendaTableAdapter()
-            dati_AziendaTA.Connection.ConnectionString = Profile.ConnectionString
-            Dim dati_AziendaTableT As WelsavioEntDataSet.Dati_AziendaDataTable = dati_AziendaTA.GetData()
-            dati_AziendaTA.Dispose()
-
-            Dim PercorsoImmaginiDE As String = If(dati_AziendaTableT(0).IsPercorsoImmaginiNull(), Nothing, dati_AziendaTableT(0).PercorsoImmagini)
-            dati_AziendaTableT.Dispose()
-
-            Dim FotoTA As New WelsavioEntDataSetTableAdapters.FotoDaCopiareTableAdapter()
-            FotoTA.Connection.ConnectionString = Profile.ConnectionString
-            Dim FotoRootT As WelsavioEntDataSet.FotoDaCopiareDataTable = FotoTA.GetData(Profile.IdTipoImmaginiGrandi.Value)
-            CopiaFotoTemp(FotoRootT, PercorsoImmaginiDE, Profile.IdTipoImmaginiGrandi.Value, 0)
-            FotoRootT.Dispose()
-
-            Dim T0_FotoTipiTA As New WelsavioEntDataSetTableAdapters.T0_FotoTipiTableAdapter()
-            T0_FotoTipiTA.Connection.ConnectionString = Profile.ConnectionString
-            Dim T0_FotoTipiT As WelsavioEntDataSet.T0_FotoTipiDataTable = T0_FotoTipiTA.GetData(Profile.IdTipoImmaginiGrandi.Value)
-            Dim c As Integer = T0_FotoTipiT.Count, i As Integer
-            For i = 1 To c
-                Dim T0_FotoTipiRow As WelsavioEntDataSet.T0_FotoTipiRow = T0_FotoTipiT(i - 1)
-                Dim IdFotoTipo As Long = T0_FotoTipiRow.IdFotoTipo
-                Dim FotoT As WelsavioEntDataSet.FotoDaCopiareDataTable = FotoTA.GetData(CInt(IdFotoTipo))
-                CopiaFotoTemp(FotoT, PercorsoImmaginiDE, IdFotoTipo, i)
-                FotoT.Dispose()
-            Next
-            T0_FotoTipiT.Dispose()
-            T0_FotoTipiTA.Dispose()
-            FotoTA.Dispose()
-
-            Dim ArticoliTA As New WelsavioEntDataSetTableAdapters.ArticoliTableAdapter()
-            ArticoliTA.Connection.ConnectionString = Profile.ConnectionString
-            ArticoliTA.Connection.Open()
-            Try
-            Sito_ArticoliTableT = ArticoliTA.GetData_ImmaginiModificate()
-
-            UpdateMinimum(Me.step6ProgressBar, 0)
-            UpdateMaximum(Me.step6ProgressBar, Sito_ArticoliTableT.Count)
-
+            UpdateMinimum(Me.step5ProgressBar, 0)
+            UpdateMaximum(Me.step5ProgressBar, 1)
+            If Not Current.Profile.FtpInitialPath.StartsWith("/") Then
+                ftpClient.SetCurrentDirectory("/" & Current.Profile.FtpInitialPath & "/" & "App_Data")
+            Else
+                ftpClient.SetCurrentDirectory(Current.Profile.FtpInitialPath & "/" & "App_Data")
+            End If
             ftpClient.SetTransferMode(ETransferMode.Binary)
+            ftpClient.PutFile(Profile.ImportDBPath, Path.GetFileName(Profile.ImportDBPath))
+            UpdateProgress(Me.step5ProgressBar, 1)
 
-            StepCount = 0
-            For Each ArticoliRow As WelsavioEntDataSet.ArticoliRow In Sito_ArticoliTableT
-                Dim FilePath As String
-                Dim Caricato As Boolean = True
-                UpdateProgress(Me.step6ProgressBar, StepCount)
+            If Not StopTest Then
+                Dim dati_AziendaTA As New WelsavioEntDataSetTableAdapters.Dati_AziendaTableAdapter()
+                dati_AziendaTA.Connection.ConnectionString = Profile.ConnectionString
+                Dim dati_AziendaTableT As WelsavioEntDataSet.Dati_AziendaDataTable = dati_AziendaTA.GetData()
+                dati_AziendaTA.Dispose()
 
-                ' Vado alla cartella delle immagini grandi
-                Dim di As Integer = SyncUtil.IndiceMassimoImmagine(ArticoliRow.Codart)
-                For c = 0 To di
+                Dim PercorsoImmaginiDE As String = If(dati_AziendaTableT(0).IsPercorsoImmaginiNull(), Nothing, dati_AziendaTableT(0).PercorsoImmagini)
+                dati_AziendaTableT.Dispose()
 
-                    FilePath = SyncUtil.PercorsoImmagineArticolo(ArticoliRow.Codart, SyncUtil.TipoImmagini.Piccole, c)
-                    If File.Exists(FilePath) Then
+                Dim FotoTA As New WelsavioEntDataSetTableAdapters.FotoDaCopiareTableAdapter()
+                FotoTA.Connection.ConnectionString = Profile.ConnectionString
+                Dim FotoRootT As WelsavioEntDataSet.FotoDaCopiareDataTable = FotoTA.GetData(Profile.IdTipoImmaginiGrandi.Value)
+                CopiaFotoTemp(FotoRootT, PercorsoImmaginiDE, Profile.IdTipoImmaginiGrandi.Value, 0)
+                FotoRootT.Dispose()
 
-                        If Not Current.Profile.FtpInitialPath.StartsWith("/") Then
-                            ftpClient.SetCurrentDirectory("/" & Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
-                        Else
-                            ftpClient.SetCurrentDirectory(Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
-                        End If
-                        Dim NewDirs As String = Path.GetDirectoryName(FilePath.Substring(Path.Combine(Current.Profile.BasePath, "Images").Length + 1)).Replace("\", "/")
-                        If Not String.IsNullOrEmpty(NewDirs) Then
-                            Dim NewDirsArray As String() = NewDirs.Split("/"c)
-                            For d = 0 To NewDirsArray.Length - 1
-                                Try
-                                    ftpClient.SetCurrentDirectory(NewDirsArray(d))
-                                Catch ex As Exception
-                                    ftpClient.MakeDir(NewDirsArray(d))
-                                    ftpClient.SetCurrentDirectory(NewDirsArray(d))
-                                End Try
-                            Next
-                        End If
-                        Try
-                            ftpClient.PutFile(FilePath, Path.GetFileName(FilePath))
-                        Catch ex As Exception
-                            MessageBox.Show(ex.Message, "Errore pubblicazione " & FilePath, MessageBoxButton.OK, MessageBoxImage.Warning)
-                            Caricato = False
-                        End Try
-                    Else
-                        If Not Current.Profile.FtpInitialPath.StartsWith("/") Then
-                            ftpClient.SetCurrentDirectory("/" & Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
-                        Else
-                            ftpClient.SetCurrentDirectory(Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
-                        End If
-                    End If
-
-                    FilePath = SyncUtil.PercorsoImmagineArticolo(ArticoliRow.Codart, SyncUtil.TipoImmagini.Medie, c)
-                    If File.Exists(FilePath) Then
-                        If Not Current.Profile.FtpInitialPath.StartsWith("/") Then
-                            ftpClient.SetCurrentDirectory("/" & Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
-                        Else
-                            ftpClient.SetCurrentDirectory(Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
-                        End If
-                        Dim NewDirs As String = Path.GetDirectoryName(FilePath.Substring(Path.Combine(Current.Profile.BasePath, "Images").Length + 1)).Replace("\", "/")
-                        If Not String.IsNullOrEmpty(NewDirs) Then
-                            Dim NewDirsArray As String() = NewDirs.Split("/"c)
-                            For d = 0 To NewDirsArray.Length - 1
-                                Try
-                                    ftpClient.SetCurrentDirectory(NewDirsArray(d))
-                                Catch ex As Exception
-                                    ftpClient.MakeDir(NewDirsArray(d))
-                                    ftpClient.SetCurrentDirectory(NewDirsArray(d))
-                                End Try
-                            Next
-                        End If
-                        Try
-                            ftpClient.PutFile(FilePath, Path.GetFileName(FilePath))
-                        Catch ex As Exception
-                            MessageBox.Show(ex.Message, "Errore pubblicazione " & FilePath, MessageBoxButton.OK, MessageBoxImage.Warning)
-                            Caricato = False
-                        End Try
-                    End If
-
-                    FilePath = SyncUtil.PercorsoImmagineArticolo(ArticoliRow.Codart, SyncUtil.TipoImmagini.Grandi, c)
-                    If File.Exists(FilePath) Then
-                        If Not Current.Profile.FtpInitialPath.StartsWith("/") Then
-                            ftpClient.SetCurrentDirectory("/" & Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
-                        Else
-                            ftpClient.SetCurrentDirectory(Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
-                        End If
-                        Dim NewDirs As String = Path.GetDirectoryName(FilePath.Substring(Path.Combine(Current.Profile.BasePath, "Images").Length + 1)).Replace("\", "/")
-                        If Not String.IsNullOrEmpty(NewDirs) Then
-                            Dim NewDirsArray As String() = NewDirs.Split("/"c)
-                            For d = 0 To NewDirsArray.Length - 1
-                                Try
-                                    ftpClient.SetCurrentDirectory(NewDirsArray(d))
-                                Catch ex As Exception
-                                    ftpClient.MakeDir(NewDirsArray(d))
-                                    ftpClient.SetCurrentDirectory(NewDirsArray(d))
-                                End Try
-                            Next
-                        End If
-                        Try
-                            ftpClient.PutFile(FilePath, Path.GetFileName(FilePath))
-                        Catch ex As Exception
-                            MessageBox.Show(ex.Message, "Errore pubblicazione " & FilePath, MessageBoxButton.OK, MessageBoxImage.Warning)
-                            Caricato = False
-                        End Try
-                    End If
+                Dim T0_FotoTipiTA As New WelsavioEntDataSetTableAdapters.T0_FotoTipiTableAdapter()
+                T0_FotoTipiTA.Connection.ConnectionString = Profile.ConnectionString
+                Dim T0_FotoTipiT As WelsavioEntDataSet.T0_FotoTipiDataTable = T0_FotoTipiTA.GetData(Profile.IdTipoImmaginiGrandi.Value)
+                Dim c As Integer = T0_FotoTipiT.Count, i As Integer
+                For i = 1 To c
+                    Dim T0_FotoTipiRow As WelsavioEntDataSet.T0_FotoTipiRow = T0_FotoTipiT(i - 1)
+                    Dim IdFotoTipo As Long = T0_FotoTipiRow.IdFotoTipo
+                    Dim FotoT As WelsavioEntDataSet.FotoDaCopiareDataTable = FotoTA.GetData(CInt(IdFotoTipo))
+                    CopiaFotoTemp(FotoT, PercorsoImmaginiDE, IdFotoTipo, i)
+                    FotoT.Dispose()
                 Next
-                If Caricato Then ArticoliTA.ImpostaAggiornamentoImmagini(False, ArticoliRow.Codart)
-                StepCount += 1
-            Next
-            Finally
-            ArticoliTA.Connection.Close()
-            End Try
-            ArticoliTA.Dispose()
+                T0_FotoTipiT.Dispose()
+                T0_FotoTipiTA.Dispose()
+                FotoTA.Dispose()
 
-            Sito_ArticoliTableT.Dispose()
+                Dim ArticoliTA As New WelsavioEntDataSetTableAdapters.ArticoliTableAdapter()
+                ArticoliTA.Connection.ConnectionString = Profile.ConnectionString
+                ArticoliTA.Connection.Open()
+                Try
+                    Sito_ArticoliTableT = ArticoliTA.GetData_ImmaginiModificate()
+
+                    UpdateMinimum(Me.step6ProgressBar, 0)
+                    UpdateMaximum(Me.step6ProgressBar, Sito_ArticoliTableT.Count)
+
+                    ftpClient.SetTransferMode(ETransferMode.Binary)
+
+                    StepCount = 0
+                    For Each ArticoliRow As WelsavioEntDataSet.ArticoliRow In Sito_ArticoliTableT
+                        Dim FilePath As String
+                        Dim Caricato As Boolean = True
+                        UpdateProgress(Me.step6ProgressBar, StepCount)
+
+                        ' Vado alla cartella delle immagini grandi
+                        Dim di As Integer = SyncUtil.IndiceMassimoImmagine(ArticoliRow.Codart)
+                        For c = 0 To di
+
+                            FilePath = SyncUtil.PercorsoImmagineArticolo(ArticoliRow.Codart, SyncUtil.TipoImmagini.Piccole, c)
+                            If File.Exists(FilePath) Then
+
+                                If Not Current.Profile.FtpInitialPath.StartsWith("/") Then
+                                    ftpClient.SetCurrentDirectory("/" & Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
+                                Else
+                                    ftpClient.SetCurrentDirectory(Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
+                                End If
+                                Dim NewDirs As String = Path.GetDirectoryName(FilePath.Substring(Path.Combine(Current.Profile.BasePath, "Images").Length + 1)).Replace("\", "/")
+                                If Not String.IsNullOrEmpty(NewDirs) Then
+                                    Dim NewDirsArray As String() = NewDirs.Split("/"c)
+                                    For d = 0 To NewDirsArray.Length - 1
+                                        Try
+                                            ftpClient.SetCurrentDirectory(NewDirsArray(d))
+                                        Catch ex As Exception
+                                            ftpClient.MakeDir(NewDirsArray(d))
+                                            ftpClient.SetCurrentDirectory(NewDirsArray(d))
+                                        End Try
+                                    Next
+                                End If
+                                Try
+                                    ftpClient.PutFile(FilePath, Path.GetFileName(FilePath))
+                                Catch ex As Exception
+                                    MessageBox.Show(ex.Message, "Errore pubblicazione " & FilePath, MessageBoxButton.OK, MessageBoxImage.Warning)
+                                    Caricato = False
+                                End Try
+                            Else
+                                If Not Current.Profile.FtpInitialPath.StartsWith("/") Then
+                                    ftpClient.SetCurrentDirectory("/" & Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
+                                Else
+                                    ftpClient.SetCurrentDirectory(Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
+                                End If
+                            End If
+
+                            FilePath = SyncUtil.PercorsoImmagineArticolo(ArticoliRow.Codart, SyncUtil.TipoImmagini.Medie, c)
+                            If File.Exists(FilePath) Then
+                                If Not Current.Profile.FtpInitialPath.StartsWith("/") Then
+                                    ftpClient.SetCurrentDirectory("/" & Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
+                                Else
+                                    ftpClient.SetCurrentDirectory(Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
+                                End If
+                                Dim NewDirs As String = Path.GetDirectoryName(FilePath.Substring(Path.Combine(Current.Profile.BasePath, "Images").Length + 1)).Replace("\", "/")
+                                If Not String.IsNullOrEmpty(NewDirs) Then
+                                    Dim NewDirsArray As String() = NewDirs.Split("/"c)
+                                    For d = 0 To NewDirsArray.Length - 1
+                                        Try
+                                            ftpClient.SetCurrentDirectory(NewDirsArray(d))
+                                        Catch ex As Exception
+                                            ftpClient.MakeDir(NewDirsArray(d))
+                                            ftpClient.SetCurrentDirectory(NewDirsArray(d))
+                                        End Try
+                                    Next
+                                End If
+                                Try
+                                    ftpClient.PutFile(FilePath, Path.GetFileName(FilePath))
+                                Catch ex As Exception
+                                    MessageBox.Show(ex.Message, "Errore pubblicazione " & FilePath, MessageBoxButton.OK, MessageBoxImage.Warning)
+                                    Caricato = False
+                                End Try
+                            End If
+
+                            FilePath = SyncUtil.PercorsoImmagineArticolo(ArticoliRow.Codart, SyncUtil.TipoImmagini.Grandi, c)
+                            If File.Exists(FilePath) Then
+                                If Not Current.Profile.FtpInitialPath.StartsWith("/") Then
+                                    ftpClient.SetCurrentDirectory("/" & Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
+                                Else
+                                    ftpClient.SetCurrentDirectory(Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
+                                End If
+                                Dim NewDirs As String = Path.GetDirectoryName(FilePath.Substring(Path.Combine(Current.Profile.BasePath, "Images").Length + 1)).Replace("\", "/")
+                                If Not String.IsNullOrEmpty(NewDirs) Then
+                                    Dim NewDirsArray As String() = NewDirs.Split("/"c)
+                                    For d = 0 To NewDirsArray.Length - 1
+                                        Try
+                                            ftpClient.SetCurrentDirectory(NewDirsArray(d))
+                                        Catch ex As Exception
+                                            ftpClient.MakeDir(NewDirsArray(d))
+                                            ftpClient.SetCurrentDirectory(NewDirsArray(d))
+                                        End Try
+                                    Next
+                                End If
+                                Try
+                                    ftpClient.PutFile(FilePath, Path.GetFileName(FilePath))
+                                Catch ex As Exception
+                                    MessageBox.Show(ex.Message, "Errore pubblicazione " & FilePath, MessageBoxButton.OK, MessageBoxImage.Warning)
+                                    Caricato = False
+                                End Try
+                            End If
+                        Next
+                        If Caricato Then ArticoliTA.ImpostaAggiornamentoImmagini(False, ArticoliRow.Codart)
+                        StepCount += 1
+                    Next
+                Finally
+                    ArticoliTA.Connection.Close()
+                End Try
+                ArticoliTA.Dispose()
+
+                Sito_ArticoliTableT.Dispose()
 
 
-            Me.Finish(Me.step6ProgressBar)
+                Me.Finish(Me.step6ProgressBar)
 
-            Finish(Me.step7ProgressBar)
-        End If
+                Finish(Me.step7ProgressBar)
+            End If
         Finally
             ftpClient.Close()
         End Try

@@ -301,137 +301,137 @@ Public Class DinProSyncDWindow
 		Dim Credenziali As New System.Net.NetworkCredential(Current.Profile.FtpUserName, Current.Profile.FtpPassword)
 		ftps.Connect(Current.Profile.FtpServer, Current.Profile.FtpPort, Credenziali, AlexPilotti.FTPS.Client.ESSLSupportMode.ClearText, Nothing, Nothing, 0, 0, 0, Nothing)
 		Try
-		UpdateProgress(step4ProgressBar, 75)
-		ftps.SetCurrentDirectory(Current.Profile.FtpInitialPath)
-		UpdateProgress(step4ProgressBar, 100)
+			UpdateProgress(step4ProgressBar, 75)
+			ftps.SetCurrentDirectory(Current.Profile.FtpInitialPath)
+			UpdateProgress(step4ProgressBar, 100)
 
-		UpdateMinimum(step5ProgressBar, 0)
-		UpdateMaximum(step5ProgressBar, 1)
-		If Not Current.Profile.FtpInitialPath.StartsWith("/") Then
-			ftps.SetCurrentDirectory("/" & Current.Profile.FtpInitialPath & "/App_Data")
-		Else
-			ftps.SetCurrentDirectory(Current.Profile.FtpInitialPath & "/App_Data")
-		End If
-		ftps.SetTransferMode(AlexPilotti.FTPS.Common.ETransferMode.Binary)
-		ftps.PutFile(Profile.ImportDBPath, IO.Path.GetFileName(Profile.ImportDBPath))
-		UpdateProgress(step5ProgressBar, 1)
+			UpdateMinimum(step5ProgressBar, 0)
+			UpdateMaximum(step5ProgressBar, 1)
+			If Not Current.Profile.FtpInitialPath.StartsWith("/") Then
+				ftps.SetCurrentDirectory("/" & Current.Profile.FtpInitialPath & "/App_Data")
+			Else
+				ftps.SetCurrentDirectory(Current.Profile.FtpInitialPath & "/App_Data")
+			End If
+			ftps.SetTransferMode(AlexPilotti.FTPS.Common.ETransferMode.Binary)
+			ftps.PutFile(Profile.ImportDBPath, IO.Path.GetFileName(Profile.ImportDBPath))
+			UpdateProgress(step5ProgressBar, 1)
 
-		Dim ArticoliTableAdapter As New WelsavioProDataSetTableAdapters.ArticoliTableAdapter
-		ArticoliTableAdapter.Connection.ConnectionString = Profile.ConnectionString
-		ArticoliTableAdapter.Connection.Open()
-		Try
-		Dim ArticoliCaricati As WelsavioProDataSet.ArticoliDataTable = ArticoliTableAdapter.GetData_ImmaginiModificate()
-		UpdateMinimum(step6ProgressBar, 0)
-		UpdateMaximum(step6ProgressBar, ArticoliCaricati.Count)
-		ftps.SetTransferMode(AlexPilotti.FTPS.Common.ETransferMode.Binary)
-		Counter = 0
-		For Each ArticoloCaricato As WelsavioProDataSet.ArticoliRow In ArticoliCaricati
-			UpdateProgress(step6ProgressBar, Counter)
-			Dim PercorsoFileImmagine As String
-			Dim NCartella As String
-			Dim vCartelle() As String
-			Dim Indice As Integer
-			Dim IndiceMassimo As Integer = SyncUtil.IndiceMassimoImmagine(ArticoloCaricato.Codart)
-			Dim ErroreImmagini As Boolean = False
-			For Indice = 0 To IndiceMassimo
-				PercorsoFileImmagine = SyncUtil.PercorsoImmagineArticolo(ArticoloCaricato.Codart, SyncUtil.TipoImmagini.Piccole, Indice)
-				If IO.File.Exists(PercorsoFileImmagine) Then
-					If Not Current.Profile.FtpInitialPath.StartsWith("/") Then
-						ftps.SetCurrentDirectory("/" & Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
-					Else
-						ftps.SetCurrentDirectory(Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
-					End If
-					NCartella = IO.Path.GetDirectoryName(PercorsoFileImmagine.Substring(IO.Path.Combine(Current.Profile.BasePath, "Images").Length + 1)).Replace("\", "/")
-					If Not String.IsNullOrEmpty(NCartella) Then
-						vCartelle = NCartella.Split("/"c)
-						For j = 0 To vCartelle.Length - 1
+			Dim ArticoliTableAdapter As New WelsavioProDataSetTableAdapters.ArticoliTableAdapter
+			ArticoliTableAdapter.Connection.ConnectionString = Profile.ConnectionString
+			ArticoliTableAdapter.Connection.Open()
+			Try
+				Dim ArticoliCaricati As WelsavioProDataSet.ArticoliDataTable = ArticoliTableAdapter.GetData_ImmaginiModificate()
+				UpdateMinimum(step6ProgressBar, 0)
+				UpdateMaximum(step6ProgressBar, ArticoliCaricati.Count)
+				ftps.SetTransferMode(AlexPilotti.FTPS.Common.ETransferMode.Binary)
+				Counter = 0
+				For Each ArticoloCaricato As WelsavioProDataSet.ArticoliRow In ArticoliCaricati
+					UpdateProgress(step6ProgressBar, Counter)
+					Dim PercorsoFileImmagine As String
+					Dim NCartella As String
+					Dim vCartelle() As String
+					Dim Indice As Integer
+					Dim IndiceMassimo As Integer = SyncUtil.IndiceMassimoImmagine(ArticoloCaricato.Codart)
+					Dim ErroreImmagini As Boolean = False
+					For Indice = 0 To IndiceMassimo
+						PercorsoFileImmagine = SyncUtil.PercorsoImmagineArticolo(ArticoloCaricato.Codart, SyncUtil.TipoImmagini.Piccole, Indice)
+						If IO.File.Exists(PercorsoFileImmagine) Then
+							If Not Current.Profile.FtpInitialPath.StartsWith("/") Then
+								ftps.SetCurrentDirectory("/" & Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
+							Else
+								ftps.SetCurrentDirectory(Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
+							End If
+							NCartella = IO.Path.GetDirectoryName(PercorsoFileImmagine.Substring(IO.Path.Combine(Current.Profile.BasePath, "Images").Length + 1)).Replace("\", "/")
+							If Not String.IsNullOrEmpty(NCartella) Then
+								vCartelle = NCartella.Split("/"c)
+								For j = 0 To vCartelle.Length - 1
+									Try
+										ftps.SetCurrentDirectory(vCartelle(j))
+									Catch ex As Exception
+										ftps.MakeDir(vCartelle(j))
+										ftps.SetCurrentDirectory(vCartelle(j))
+									End Try
+								Next
+							End If
 							Try
-								ftps.SetCurrentDirectory(vCartelle(j))
+								ftps.PutFile(PercorsoFileImmagine, IO.Path.GetFileName(PercorsoFileImmagine))
 							Catch ex As Exception
-								ftps.MakeDir(vCartelle(j))
-								ftps.SetCurrentDirectory(vCartelle(j))
+								System.Windows.MessageBox.Show(ex.Message, "Errore pubblicazione " & PercorsoFileImmagine, System.Windows.MessageBoxButton.OK, System.Windows.MessageBoxImage.Exclamation)
+								ErroreImmagini = True
 							End Try
-						Next
-					End If
-					Try
-						ftps.PutFile(PercorsoFileImmagine, IO.Path.GetFileName(PercorsoFileImmagine))
-					Catch ex As Exception
-						System.Windows.MessageBox.Show(ex.Message, "Errore pubblicazione " & PercorsoFileImmagine, System.Windows.MessageBoxButton.OK, System.Windows.MessageBoxImage.Exclamation)
-						ErroreImmagini = True
-					End Try
-				Else
-					If Not Current.Profile.FtpInitialPath.StartsWith("/") Then
-						ftps.SetCurrentDirectory("/" & Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
-					Else
-						ftps.SetCurrentDirectory(Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
-					End If
-				End If
+						Else
+							If Not Current.Profile.FtpInitialPath.StartsWith("/") Then
+								ftps.SetCurrentDirectory("/" & Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
+							Else
+								ftps.SetCurrentDirectory(Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
+							End If
+						End If
 
-				PercorsoFileImmagine = SyncUtil.PercorsoImmagineArticolo(ArticoloCaricato.Codart, SyncUtil.TipoImmagini.Medie, Indice)
-				If IO.File.Exists(PercorsoFileImmagine) Then
-					If Not Current.Profile.FtpInitialPath.StartsWith("/") Then
-						ftps.SetCurrentDirectory("/" & Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
-					Else
-						ftps.SetCurrentDirectory(Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
-					End If
-					NCartella = IO.Path.GetDirectoryName(PercorsoFileImmagine.Substring(IO.Path.Combine(Current.Profile.BasePath, "Images").Length + 1)).Replace("\", "/")
-					If Not String.IsNullOrEmpty(NCartella) Then
-						vCartelle = NCartella.Split("/"c)
-						For j = 0 To vCartelle.Length - 1
+						PercorsoFileImmagine = SyncUtil.PercorsoImmagineArticolo(ArticoloCaricato.Codart, SyncUtil.TipoImmagini.Medie, Indice)
+						If IO.File.Exists(PercorsoFileImmagine) Then
+							If Not Current.Profile.FtpInitialPath.StartsWith("/") Then
+								ftps.SetCurrentDirectory("/" & Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
+							Else
+								ftps.SetCurrentDirectory(Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
+							End If
+							NCartella = IO.Path.GetDirectoryName(PercorsoFileImmagine.Substring(IO.Path.Combine(Current.Profile.BasePath, "Images").Length + 1)).Replace("\", "/")
+							If Not String.IsNullOrEmpty(NCartella) Then
+								vCartelle = NCartella.Split("/"c)
+								For j = 0 To vCartelle.Length - 1
+									Try
+										ftps.SetCurrentDirectory(vCartelle(j))
+									Catch ex As Exception
+										ftps.MakeDir(vCartelle(j))
+										ftps.SetCurrentDirectory(vCartelle(j))
+									End Try
+								Next
+							End If
 							Try
-								ftps.SetCurrentDirectory(vCartelle(j))
+								ftps.PutFile(PercorsoFileImmagine, IO.Path.GetFileName(PercorsoFileImmagine))
 							Catch ex As Exception
-								ftps.MakeDir(vCartelle(j))
-								ftps.SetCurrentDirectory(vCartelle(j))
+								System.Windows.MessageBox.Show(ex.Message, "Errore pubblicazione " & PercorsoFileImmagine, System.Windows.MessageBoxButton.OK, System.Windows.MessageBoxImage.Exclamation)
+								ErroreImmagini = True
 							End Try
-						Next
-					End If
-					Try
-						ftps.PutFile(PercorsoFileImmagine, IO.Path.GetFileName(PercorsoFileImmagine))
-					Catch ex As Exception
-						System.Windows.MessageBox.Show(ex.Message, "Errore pubblicazione " & PercorsoFileImmagine, System.Windows.MessageBoxButton.OK, System.Windows.MessageBoxImage.Exclamation)
-						ErroreImmagini = True
-					End Try
-				End If
+						End If
 
-				PercorsoFileImmagine = SyncUtil.PercorsoImmagineArticolo(ArticoloCaricato.Codart, SyncUtil.TipoImmagini.Grandi, Indice)
-				If IO.File.Exists(PercorsoFileImmagine) Then
-					If Not Current.Profile.FtpInitialPath.StartsWith("/") Then
-						ftps.SetCurrentDirectory("/" & Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
-					Else
-						ftps.SetCurrentDirectory(Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
-					End If
-					NCartella = IO.Path.GetDirectoryName(PercorsoFileImmagine.Substring(IO.Path.Combine(Current.Profile.BasePath, "Images").Length + 1)).Replace("\", "/")
-					If Not String.IsNullOrEmpty(NCartella) Then
-						vCartelle = NCartella.Split("/"c)
-						For j = 0 To vCartelle.Length - 1
+						PercorsoFileImmagine = SyncUtil.PercorsoImmagineArticolo(ArticoloCaricato.Codart, SyncUtil.TipoImmagini.Grandi, Indice)
+						If IO.File.Exists(PercorsoFileImmagine) Then
+							If Not Current.Profile.FtpInitialPath.StartsWith("/") Then
+								ftps.SetCurrentDirectory("/" & Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
+							Else
+								ftps.SetCurrentDirectory(Current.Profile.FtpInitialPath & "/" & Current.Profile.FtpImagesRelativePath.Replace("\", "/"))
+							End If
+							NCartella = IO.Path.GetDirectoryName(PercorsoFileImmagine.Substring(IO.Path.Combine(Current.Profile.BasePath, "Images").Length + 1)).Replace("\", "/")
+							If Not String.IsNullOrEmpty(NCartella) Then
+								vCartelle = NCartella.Split("/"c)
+								For j = 0 To vCartelle.Length - 1
+									Try
+										ftps.SetCurrentDirectory(vCartelle(j))
+									Catch ex As Exception
+										ftps.MakeDir(vCartelle(j))
+										ftps.SetCurrentDirectory(vCartelle(j))
+									End Try
+								Next
+							End If
 							Try
-								ftps.SetCurrentDirectory(vCartelle(j))
+								ftps.PutFile(PercorsoFileImmagine, IO.Path.GetFileName(PercorsoFileImmagine))
 							Catch ex As Exception
-								ftps.MakeDir(vCartelle(j))
-								ftps.SetCurrentDirectory(vCartelle(j))
+								System.Windows.MessageBox.Show(ex.Message, "Errore pubblicazione " & PercorsoFileImmagine, System.Windows.MessageBoxButton.OK, System.Windows.MessageBoxImage.Exclamation)
+								ErroreImmagini = True
 							End Try
-						Next
-					End If
-					Try
-						ftps.PutFile(PercorsoFileImmagine, IO.Path.GetFileName(PercorsoFileImmagine))
-					Catch ex As Exception
-						System.Windows.MessageBox.Show(ex.Message, "Errore pubblicazione " & PercorsoFileImmagine, System.Windows.MessageBoxButton.OK, System.Windows.MessageBoxImage.Exclamation)
-						ErroreImmagini = True
-					End Try
-				End If
-			Next
-			If Not ErroreImmagini Then ArticoliTableAdapter.ImpostaAggiornamentoImmagini(False, ArticoloCaricato.Codart)
-			Counter += 1
-		Next
-		ArticoliCaricati.Dispose()
+						End If
+					Next
+					If Not ErroreImmagini Then ArticoliTableAdapter.ImpostaAggiornamentoImmagini(False, ArticoloCaricato.Codart)
+					Counter += 1
+				Next
+				ArticoliCaricati.Dispose()
+			Finally
+				ArticoliTableAdapter.Connection.Close()
+			End Try
+			ArticoliTableAdapter.Dispose()
+			Finish(step6ProgressBar)
 		Finally
-		ArticoliTableAdapter.Connection.Close()
-		End Try
-		ArticoliTableAdapter.Dispose()
-		Finish(step6ProgressBar)
-		Finally
-		ftps.Close()
+			ftps.Close()
 		End Try
 
 		Finish(step7ProgressBar)

@@ -342,87 +342,87 @@ Public Class SyncProfile
     ''' </summary>
     Private Sub LoadPropertiesFromAccessDb()
         Using cn As New OleDb.OleDbConnection(p_ConnectionString), cmd As New OleDb.OleDbCommand("SELECT * FROM [Tabella Generica] WHERE (Tipo = 126)", cn)
-        cn.Open()
-        cmd.CommandType = CommandType.Text
-        Using dr As OleDb.OleDbDataReader = cmd.ExecuteReader()
-        If dr.Read Then
-            Dim ordinal As Integer = dr.GetOrdinal("classificazione")
-            If Not dr.IsDBNull(ordinal) Then
-                ' The expected format is six integers, e.g. "32;32;64;64;256;256" for small,
-                ' medium and large width/height. With fewer than six parts all sizes keep their
-                ' current values. Extra parts are ignored. A non-numeric part throws after the
-                ' earlier sizes were already assigned.
-                Dim split As String() = dr.GetString(ordinal).Split(";"c)
-                If split.Length >= 6 Then
-                    p_SmallImageWidth = Convert.ToInt32(split(0))
-                    p_SmallImageHeight = Convert.ToInt32(split(1))
-                    p_MediumImageWidth = Convert.ToInt32(split(2))
-                    p_MediumImageHeight = Convert.ToInt32(split(3))
-                    p_LargeImageWidth = Convert.ToInt32(split(4))
-                    p_LargeImageHeight = Convert.ToInt32(split(5))
+            cn.Open()
+            cmd.CommandType = CommandType.Text
+            Using dr As OleDb.OleDbDataReader = cmd.ExecuteReader()
+                If dr.Read Then
+                    Dim ordinal As Integer = dr.GetOrdinal("classificazione")
+                    If Not dr.IsDBNull(ordinal) Then
+                        ' The expected format is six integers, e.g. "32;32;64;64;256;256" for small,
+                        ' medium and large width/height. With fewer than six parts all sizes keep their
+                        ' current values. Extra parts are ignored. A non-numeric part throws after the
+                        ' earlier sizes were already assigned.
+                        Dim split As String() = dr.GetString(ordinal).Split(";"c)
+                        If split.Length >= 6 Then
+                            p_SmallImageWidth = Convert.ToInt32(split(0))
+                            p_SmallImageHeight = Convert.ToInt32(split(1))
+                            p_MediumImageWidth = Convert.ToInt32(split(2))
+                            p_MediumImageHeight = Convert.ToInt32(split(3))
+                            p_LargeImageWidth = Convert.ToInt32(split(4))
+                            p_LargeImageHeight = Convert.ToInt32(split(5))
+                        End If
+                    End If
+                    ordinal = dr.GetOrdinal("n1")
+                    If Not dr.IsDBNull(ordinal) Then
+                        ' GetDouble requires the column to be a floating-point type. 1 selects
+                        ' DinECommerce and 2 selects ZenCart; any other value leaves CommerceSite
+                        ' unchanged.
+                        Dim n1 As Double = dr.GetDouble(ordinal)
+                        If n1 = 1 Then
+                            p_CommerceSite = SiteType.DinECommerce
+                        ElseIf n1 = 2 Then
+                            p_CommerceSite = SiteType.ZenCart
+                        End If
+                    End If
+                    ordinal = dr.GetOrdinal("n2")
+                    If Not dr.IsDBNull(ordinal) Then
+                        ' CInt rounds to the nearest even integer on .5, e.g. 21.5 becomes 22.
+                        p_FtpPort = CInt(dr.GetDouble(ordinal))
+                    End If
+                    ordinal = dr.GetOrdinal("c3")
+                    If Not dr.IsDBNull(ordinal) Then
+                        p_FtpUserName = dr.GetString(ordinal)
+                    End If
+                    ordinal = dr.GetOrdinal("c4")
+                    If Not dr.IsDBNull(ordinal) Then
+                        p_FtpPassword = dr.GetString(ordinal)
+                    End If
+                    ordinal = dr.GetOrdinal("d2")
+                    If Not dr.IsDBNull(ordinal) Then
+                        p_FtpServer = dr.GetString(ordinal)
+                    End If
+                    ordinal = dr.GetOrdinal("d3")
+                    If Not dr.IsDBNull(ordinal) Then
+                        p_FtpInitialPath = dr.GetString(ordinal)
+                    End If
+                    ordinal = dr.GetOrdinal("d4")
+                    If Not dr.IsDBNull(ordinal) Then
+                        p_FtpImagesRelativePath = dr.GetString(ordinal)
+                    End If
+                    ordinal = dr.GetOrdinal("Note")
+                    If Not dr.IsDBNull(ordinal) Then
+                        p_BasePath = dr.GetString(ordinal)
+                    End If
+                    ' This must stay after the n1 read, because the site type decides whether the admin
+                    ' and URL columns are loaded.
+                    If p_CommerceSite = SiteType.DinECommerce Then
+                        ordinal = dr.GetOrdinal("c5")
+                        If Not dr.IsDBNull(ordinal) Then
+                            p_SiteAdmin = dr.GetString(ordinal)
+                        End If
+                        ordinal = dr.GetOrdinal("descrizione")
+                        If Not dr.IsDBNull(ordinal) Then
+                            p_SiteAdminPwd = dr.GetString(ordinal)
+                        End If
+                        ordinal = dr.GetOrdinal("c6")
+                        If Not dr.IsDBNull(ordinal) Then
+                            p_SiteURL = dr.GetString(ordinal)
+                        End If
+                    End If
                 End If
-            End If
-            ordinal = dr.GetOrdinal("n1")
-            If Not dr.IsDBNull(ordinal) Then
-                ' GetDouble requires the column to be a floating-point type. 1 selects
-                ' DinECommerce and 2 selects ZenCart; any other value leaves CommerceSite
-                ' unchanged.
-                Dim n1 As Double = dr.GetDouble(ordinal)
-                If n1 = 1 Then
-                    p_CommerceSite = SiteType.DinECommerce
-                ElseIf n1 = 2 Then
-                    p_CommerceSite = SiteType.ZenCart
-                End If
-            End If
-            ordinal = dr.GetOrdinal("n2")
-            If Not dr.IsDBNull(ordinal) Then
-                ' CInt rounds to the nearest even integer on .5, e.g. 21.5 becomes 22.
-                p_FtpPort = CInt(dr.GetDouble(ordinal))
-            End If
-            ordinal = dr.GetOrdinal("c3")
-            If Not dr.IsDBNull(ordinal) Then
-                p_FtpUserName = dr.GetString(ordinal)
-            End If
-            ordinal = dr.GetOrdinal("c4")
-            If Not dr.IsDBNull(ordinal) Then
-                p_FtpPassword = dr.GetString(ordinal)
-            End If
-            ordinal = dr.GetOrdinal("d2")
-            If Not dr.IsDBNull(ordinal) Then
-                p_FtpServer = dr.GetString(ordinal)
-            End If
-            ordinal = dr.GetOrdinal("d3")
-            If Not dr.IsDBNull(ordinal) Then
-                p_FtpInitialPath = dr.GetString(ordinal)
-            End If
-            ordinal = dr.GetOrdinal("d4")
-            If Not dr.IsDBNull(ordinal) Then
-                p_FtpImagesRelativePath = dr.GetString(ordinal)
-            End If
-            ordinal = dr.GetOrdinal("Note")
-            If Not dr.IsDBNull(ordinal) Then
-                p_BasePath = dr.GetString(ordinal)
-            End If
-            ' This must stay after the n1 read, because the site type decides whether the admin
-            ' and URL columns are loaded.
-            If p_CommerceSite = SiteType.DinECommerce Then
-                ordinal = dr.GetOrdinal("c5")
-                If Not dr.IsDBNull(ordinal) Then
-                    p_SiteAdmin = dr.GetString(ordinal)
-                End If
-                ordinal = dr.GetOrdinal("descrizione")
-                If Not dr.IsDBNull(ordinal) Then
-                    p_SiteAdminPwd = dr.GetString(ordinal)
-                End If
-                ordinal = dr.GetOrdinal("c6")
-                If Not dr.IsDBNull(ordinal) Then
-                    p_SiteURL = dr.GetString(ordinal)
-                End If
-            End If
-        End If
-        dr.Close()
-        cn.Close()
-        End Using
+                dr.Close()
+                cn.Close()
+            End Using
         End Using
     End Sub
     ''' <summary>
@@ -431,82 +431,82 @@ Public Class SyncProfile
     ''' </summary>
     Private Sub LoadPropertiesFromSqlDb()
         Using cn As New SqlClient.SqlConnection(p_ConnectionString), cmd As New SqlClient.SqlCommand("SELECT * FROM [T0 Generica] WHERE (Tipo = 126)", cn)
-        cn.Open()
-        cmd.CommandType = CommandType.Text
-        Using dr As SqlClient.SqlDataReader = cmd.ExecuteReader()
-        If dr.Read Then
-            Dim ordinal As Integer = dr.GetOrdinal("classificazione")
-            If Not dr.IsDBNull(ordinal) Then
-                Dim split As String() = dr.GetString(ordinal).Split(";"c)
-                If split.Length >= 6 Then
-                    p_SmallImageWidth = Convert.ToInt32(split(0))
-                    p_SmallImageHeight = Convert.ToInt32(split(1))
-                    p_MediumImageWidth = Convert.ToInt32(split(2))
-                    p_MediumImageHeight = Convert.ToInt32(split(3))
-                    p_LargeImageWidth = Convert.ToInt32(split(4))
-                    p_LargeImageHeight = Convert.ToInt32(split(5))
+            cn.Open()
+            cmd.CommandType = CommandType.Text
+            Using dr As SqlClient.SqlDataReader = cmd.ExecuteReader()
+                If dr.Read Then
+                    Dim ordinal As Integer = dr.GetOrdinal("classificazione")
+                    If Not dr.IsDBNull(ordinal) Then
+                        Dim split As String() = dr.GetString(ordinal).Split(";"c)
+                        If split.Length >= 6 Then
+                            p_SmallImageWidth = Convert.ToInt32(split(0))
+                            p_SmallImageHeight = Convert.ToInt32(split(1))
+                            p_MediumImageWidth = Convert.ToInt32(split(2))
+                            p_MediumImageHeight = Convert.ToInt32(split(3))
+                            p_LargeImageWidth = Convert.ToInt32(split(4))
+                            p_LargeImageHeight = Convert.ToInt32(split(5))
+                        End If
+                    End If
+                    ordinal = dr.GetOrdinal("n1")
+                    If Not dr.IsDBNull(ordinal) Then
+                        Dim n1 As Double = dr.GetDouble(ordinal)
+                        If n1 = 1 Then
+                            p_CommerceSite = SiteType.DinECommerce
+                        ElseIf n1 = 2 Then
+                            p_CommerceSite = SiteType.ZenCart
+                        End If
+                    End If
+                    ordinal = dr.GetOrdinal("n2")
+                    If Not dr.IsDBNull(ordinal) Then
+                        p_FtpPort = CInt(dr.GetDouble(ordinal))
+                    End If
+                    ordinal = dr.GetOrdinal("n3")
+                    If Not dr.IsDBNull(ordinal) Then
+                        ' The double is rounded by CInt, as for the port.
+                        p_IdTipoImmaginiGrandi = CInt(dr.GetDouble(ordinal))
+                    End If
+                    ordinal = dr.GetOrdinal("c3")
+                    If Not dr.IsDBNull(ordinal) Then
+                        p_FtpUserName = dr.GetString(ordinal)
+                    End If
+                    ordinal = dr.GetOrdinal("c4")
+                    If Not dr.IsDBNull(ordinal) Then
+                        p_FtpPassword = dr.GetString(ordinal)
+                    End If
+                    ordinal = dr.GetOrdinal("d2")
+                    If Not dr.IsDBNull(ordinal) Then
+                        p_FtpServer = dr.GetString(ordinal)
+                    End If
+                    ordinal = dr.GetOrdinal("d3")
+                    If Not dr.IsDBNull(ordinal) Then
+                        p_FtpInitialPath = dr.GetString(ordinal)
+                    End If
+                    ordinal = dr.GetOrdinal("d4")
+                    If Not dr.IsDBNull(ordinal) Then
+                        p_FtpImagesRelativePath = dr.GetString(ordinal)
+                    End If
+                    ordinal = dr.GetOrdinal("Note")
+                    If Not dr.IsDBNull(ordinal) Then
+                        p_BasePath = dr.GetString(ordinal)
+                    End If
+                    If p_CommerceSite = SiteType.DinECommerce Then
+                        ordinal = dr.GetOrdinal("c5")
+                        If Not dr.IsDBNull(ordinal) Then
+                            p_SiteAdmin = dr.GetString(ordinal)
+                        End If
+                        ordinal = dr.GetOrdinal("descrizione")
+                        If Not dr.IsDBNull(ordinal) Then
+                            p_SiteAdminPwd = dr.GetString(ordinal)
+                        End If
+                        ordinal = dr.GetOrdinal("c6")
+                        If Not dr.IsDBNull(ordinal) Then
+                            p_SiteURL = dr.GetString(ordinal)
+                        End If
+                    End If
                 End If
-            End If
-            ordinal = dr.GetOrdinal("n1")
-            If Not dr.IsDBNull(ordinal) Then
-                Dim n1 As Double = dr.GetDouble(ordinal)
-                If n1 = 1 Then
-                    p_CommerceSite = SiteType.DinECommerce
-                ElseIf n1 = 2 Then
-                    p_CommerceSite = SiteType.ZenCart
-                End If
-            End If
-            ordinal = dr.GetOrdinal("n2")
-            If Not dr.IsDBNull(ordinal) Then
-                p_FtpPort = CInt(dr.GetDouble(ordinal))
-            End If
-            ordinal = dr.GetOrdinal("n3")
-            If Not dr.IsDBNull(ordinal) Then
-                ' The double is rounded by CInt, as for the port.
-                p_IdTipoImmaginiGrandi = CInt(dr.GetDouble(ordinal))
-            End If
-            ordinal = dr.GetOrdinal("c3")
-            If Not dr.IsDBNull(ordinal) Then
-                p_FtpUserName = dr.GetString(ordinal)
-            End If
-            ordinal = dr.GetOrdinal("c4")
-            If Not dr.IsDBNull(ordinal) Then
-                p_FtpPassword = dr.GetString(ordinal)
-            End If
-            ordinal = dr.GetOrdinal("d2")
-            If Not dr.IsDBNull(ordinal) Then
-                p_FtpServer = dr.GetString(ordinal)
-            End If
-            ordinal = dr.GetOrdinal("d3")
-            If Not dr.IsDBNull(ordinal) Then
-                p_FtpInitialPath = dr.GetString(ordinal)
-            End If
-            ordinal = dr.GetOrdinal("d4")
-            If Not dr.IsDBNull(ordinal) Then
-                p_FtpImagesRelativePath = dr.GetString(ordinal)
-            End If
-            ordinal = dr.GetOrdinal("Note")
-            If Not dr.IsDBNull(ordinal) Then
-                p_BasePath = dr.GetString(ordinal)
-            End If
-            If p_CommerceSite = SiteType.DinECommerce Then
-                ordinal = dr.GetOrdinal("c5")
-                If Not dr.IsDBNull(ordinal) Then
-                    p_SiteAdmin = dr.GetString(ordinal)
-                End If
-                ordinal = dr.GetOrdinal("descrizione")
-                If Not dr.IsDBNull(ordinal) Then
-                    p_SiteAdminPwd = dr.GetString(ordinal)
-                End If
-                ordinal = dr.GetOrdinal("c6")
-                If Not dr.IsDBNull(ordinal) Then
-                    p_SiteURL = dr.GetString(ordinal)
-                End If
-            End If
-        End If
-        dr.Close()
-        cn.Close()
-        End Using
+                dr.Close()
+                cn.Close()
+            End Using
         End Using
     End Sub
     ''' <summary>
