@@ -386,7 +386,7 @@ Partial Public Class SyncWindow
         Dim ftpClient As New FTPSClient()
         UpdateProgress(Me.step4ProgressBar, 50)
         Dim Cred As New System.Net.NetworkCredential(Current.Profile.FtpUserName, Current.Profile.FtpPassword)
-        ftpClient.Connect(Current.Profile.FtpServer, Current.Profile.FtpPort, Cred, ESSLSupportMode.ClearText, Nothing, Nothing, 0, 0, 0, Nothing)
+        ftpClient.Connect(Current.Profile.FtpServer, Current.Profile.FtpPort, Cred, ESSLSupportMode.ControlAndDataChannelsRequired, Nothing, Nothing, 0, 0, 0, Nothing)
         Try
             UpdateProgress(Me.step4ProgressBar, 75)
             ftpClient.SetCurrentDirectory(Current.Profile.FtpInitialPath)
@@ -585,7 +585,7 @@ Partial Public Class SyncWindow
 
 
         ftpClient = New FTPSClient()
-        ftpClient.Connect(Current.Profile.FtpServer, Current.Profile.FtpPort, Cred, ESSLSupportMode.ClearText, Nothing, Nothing, 0, 0, 0, Nothing)
+        ftpClient.Connect(Current.Profile.FtpServer, Current.Profile.FtpPort, Cred, ESSLSupportMode.ControlAndDataChannelsRequired, Nothing, Nothing, 0, 0, 0, Nothing)
         ftpClient.SetCurrentDirectory(Current.Profile.FtpInitialPath)
 
         If Not Current.Profile.FtpInitialPath.StartsWith("/") Then
@@ -688,7 +688,7 @@ Partial Public Class SyncWindow
 
         ftpClient = New FTPSClient()
         UpdateProgress(Me.step4ProgressBar, 50)
-        ftpClient.Connect(Current.Profile.FtpServer, Current.Profile.FtpPort, Cred, ESSLSupportMode.ClearText, Nothing, Nothing, 0, 0, 0, Nothing)
+        ftpClient.Connect(Current.Profile.FtpServer, Current.Profile.FtpPort, Cred, ESSLSupportMode.ControlAndDataChannelsRequired, Nothing, Nothing, 0, 0, 0, Nothing)
         UpdateProgress(Me.step4ProgressBar, 75)
         ftpClient.SetCurrentDirectory(Current.Profile.FtpInitialPath)
         UpdateProgress(Me.step4ProgressBar, 100)

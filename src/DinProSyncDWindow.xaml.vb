@@ -299,7 +299,7 @@ Public Class DinProSyncDWindow
 		Dim ftps As New AlexPilotti.FTPS.Client.FTPSClient
 		UpdateProgress(step4ProgressBar, 50)
 		Dim Credenziali As New System.Net.NetworkCredential(Current.Profile.FtpUserName, Current.Profile.FtpPassword)
-		ftps.Connect(Current.Profile.FtpServer, Current.Profile.FtpPort, Credenziali, AlexPilotti.FTPS.Client.ESSLSupportMode.ClearText, Nothing, Nothing, 0, 0, 0, Nothing)
+		ftps.Connect(Current.Profile.FtpServer, Current.Profile.FtpPort, Credenziali, AlexPilotti.FTPS.Client.ESSLSupportMode.ControlAndDataChannelsRequired, Nothing, Nothing, 0, 0, 0, Nothing)
 		Try
 			UpdateProgress(step4ProgressBar, 75)
 			ftps.SetCurrentDirectory(Current.Profile.FtpInitialPath)
@@ -454,7 +454,7 @@ Public Class DinProSyncDWindow
 		SER = Service.Esporta(Profile.SiteAdmin, Profile.SiteAdminPwd)
 		If SER.Status = False Then Throw New System.ApplicationException(SER.FailureReason)
 		ftps = New AlexPilotti.FTPS.Client.FTPSClient
-		ftps.Connect(Current.Profile.FtpServer, Current.Profile.FtpPort, Credenziali, AlexPilotti.FTPS.Client.ESSLSupportMode.ClearText, Nothing, Nothing, 0, 0, 0, Nothing)
+		ftps.Connect(Current.Profile.FtpServer, Current.Profile.FtpPort, Credenziali, AlexPilotti.FTPS.Client.ESSLSupportMode.ControlAndDataChannelsRequired, Nothing, Nothing, 0, 0, 0, Nothing)
 		ftps.SetCurrentDirectory(Current.Profile.FtpInitialPath)
 		If Not Current.Profile.FtpInitialPath.StartsWith("/") Then
 			ftps.SetCurrentDirectory("/" & Current.Profile.FtpInitialPath & "/App_Data")
@@ -590,7 +590,7 @@ Public Class DinProSyncDWindow
 
 		ftps = New AlexPilotti.FTPS.Client.FTPSClient
 		UpdateProgress(step4ProgressBar, 50)
-		ftps.Connect(Current.Profile.FtpServer, Current.Profile.FtpPort, Credenziali, AlexPilotti.FTPS.Client.ESSLSupportMode.ClearText, Nothing, Nothing, 0, 0, 0, Nothing)
+		ftps.Connect(Current.Profile.FtpServer, Current.Profile.FtpPort, Credenziali, AlexPilotti.FTPS.Client.ESSLSupportMode.ControlAndDataChannelsRequired, Nothing, Nothing, 0, 0, 0, Nothing)
 		UpdateProgress(step4ProgressBar, 75)
 		ftps.SetCurrentDirectory(Current.Profile.FtpInitialPath)
 		UpdateProgress(step4ProgressBar, 100)

@@ -479,7 +479,7 @@ Public Class ProductSyncWindow
                     Current.Profile.FtpServer, _
                     Current.Profile.FtpPort, _
                     cred, _
-                    ESSLSupportMode.ClearText)
+                    ESSLSupportMode.ControlAndDataChannelsRequired)
 
 
                 UpdateProgress(connectProgressBar, 75)
@@ -545,7 +545,7 @@ Public Class ProductSyncWindow
                     Current.Profile.FtpServer, _
                     Current.Profile.FtpPort, _
                     cred, _
-                    ESSLSupportMode.ClearText)
+                    ESSLSupportMode.ControlAndDataChannelsRequired)
 
                 Dim codartFalliti As New HashSet(Of String)
                 For Each FtpImage In FtpImages

@@ -1,6 +1,7 @@
 ' Stand-in for the AlexPilotti FTPS client, which no package registry serves: only the members the
-' sync windows call. It works over plain FTP (ESSLSupportMode.ClearText, all the callers ask for)
-' by handing each call on to FluentFTP's FtpClient.
+' sync windows call. It works over explicit FTPS, TLS on the control and data channels
+' (ESSLSupportMode.ControlAndDataChannelsRequired, all the callers ask for), by handing each call
+' on to FluentFTP's FtpClient.
 Namespace AlexPilotti.FTPS.Common
 
     Public Enum ETransferMode
@@ -13,7 +14,7 @@ End Namespace
 Namespace AlexPilotti.FTPS.Client
 
     Public Enum ESSLSupportMode
-        ClearText
+        ControlAndDataChannelsRequired
     End Enum
 
     Public Class FTPSClient
@@ -26,12 +27,14 @@ Namespace AlexPilotti.FTPS.Client
             client.Host = hostname
             client.Port = port
             client.Credentials = credential
+            client.Config.EncryptionMode = FluentFTP.FtpEncryptionMode.Explicit
+            client.Config.DataConnectionEncryption = True
             client.Connect()
         End Sub
 
         ''' <summary>
-        ''' The callers pass Nothing, Nothing, 0, 0, 0, Nothing: in clear text the certificate and
-        ''' cipher-strength arguments play no part, and a Nothing timeout keeps the default.
+        ''' The callers pass Nothing, Nothing, 0, 0, 0, Nothing: the server's certificate gets the
+        ''' system's check, no client certificate is sent, and the TLS and timeout defaults stay.
         ''' </summary>
         Public Sub Connect(hostname As String, port As Integer, credential As System.Net.NetworkCredential,
                            sslSupportMode As ESSLSupportMode,
