@@ -28,7 +28,6 @@ Namespace AlexPilotti.FTPS.Client
             client.Port = port
             client.Credentials = credential
             client.Config.EncryptionMode = FluentFTP.FtpEncryptionMode.Explicit
-            client.Config.DataConnectionEncryption = True
             client.Connect()
         End Sub
 
